@@ -65,13 +65,13 @@ Partial Public Class Form1
         writer.Close()
     End Sub
 
-    Private Sub ToolStripButton19_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton19_Click(sender As Object, e As EventArgs) Handles ToolStripButton19.Click
         On Error Resume Next
         ' Handlers are called with Nothing for sender and e, so the targets must not depend on
         ' either.
         group_ToolStripMenuItem_Click(Nothing, Nothing)
     End Sub
-    Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton7_Click(sender As Object, e As EventArgs) Handles ToolStripButton7.Click
         On Error Resume Next
         なうペタToolStripMenuItem_Click(Nothing, Nothing)
 
@@ -288,7 +288,7 @@ Partial Public Class Form1
         writer.Close()
     End Sub
 
-    Private Sub ToolStripMenuItem37_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem37_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem37.Click
         '今日ついたペタに感謝のペタ返し
         Call shokisetei_Click(Nothing, Nothing)
         petaURL = "http://peta.ameba.jp/p/showPeta.do"
@@ -410,7 +410,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem38_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem38_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem38.Click
         '　ついたペタ20名分"
         Call shokisetei_Click(Nothing, Nothing)
         Call pageyomikomi_Click(Nothing, Nothing)
@@ -493,7 +493,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem39_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem39_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem39.Click
         '　ついたペタ40名分"
         Call shokisetei_Click(Nothing, Nothing)
         Call pageyomikomi_Click(Nothing, Nothing)
@@ -505,7 +505,7 @@ Partial Public Class Form1
         Call kanshapeta_Button55555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem49_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem49_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem49.Click
         '　ついたペタ60名分"
         Call shokisetei_Click(Nothing, Nothing)
         Call pageyomikomi_Click(Nothing, Nothing)
@@ -517,7 +517,7 @@ Partial Public Class Form1
         Call kanshapeta_Button55555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem41_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem41_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem41.Click
         '　ついたペタ80名分"
         Call shokisetei_Click(Nothing, Nothing)
         Call pageyomikomi_Click(Nothing, Nothing)
@@ -529,7 +529,7 @@ Partial Public Class Form1
         Call kanshapeta_Button55555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem50_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem50_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem50.Click
         '　ついたペタ100名分"
         Call shokisetei_Click(Nothing, Nothing)
         Call pageyomikomi_Click(Nothing, Nothing)
@@ -541,7 +541,7 @@ Partial Public Class Form1
         Call kanshapeta_Button55555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem40_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem40_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem40.Click
         '　ついたペタ200名分"
         Call shokisetei_Click(Nothing, Nothing)
         Call pageyomikomi_Click(Nothing, Nothing)
@@ -553,7 +553,7 @@ Partial Public Class Form1
         Call kanshapeta_Button55555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem53_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem53_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem53.Click
         '　ついたペタ300名分"
         Call shokisetei_Click(Nothing, Nothing)
         Call pageyomikomi_Click(Nothing, Nothing)
@@ -565,7 +565,7 @@ Partial Public Class Form1
         Call kanshapeta_Button55555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem52_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem52_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem52.Click
         '　ついたペタ400名分"
         Call shokisetei_Click(Nothing, Nothing)
         Call pageyomikomi_Click(Nothing, Nothing)
@@ -577,7 +577,7 @@ Partial Public Class Form1
         Call kanshapeta_Button55555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem51_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem51_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem51.Click
         '　ついたペタ500名分"
         Call shokisetei_Click(Nothing, Nothing)
         Call pageyomikomi_Click(Nothing, Nothing)
@@ -589,7 +589,7 @@ Partial Public Class Form1
         Call kanshapeta_Button55555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem62_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem62_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem62.Click
         '　つけたペタ20名分"
         On Error Resume Next
         Call shokisetei_Click(Nothing, Nothing)
@@ -673,7 +673,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem61_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem61_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem61.Click
         '　つけたペタ40名分"
         On Error Resume Next
         Call shokisetei_Click(Nothing, Nothing)
@@ -686,7 +686,7 @@ Partial Public Class Form1
         Call kanshapeta_Button55566_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem60_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem60_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem60.Click
         '　つけたペタ60名分"
         On Error Resume Next
         Call shokisetei_Click(Nothing, Nothing)
@@ -699,7 +699,7 @@ Partial Public Class Form1
         Call kanshapeta_Button55566_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem59_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem59_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem59.Click
         '　つけたペタ80名分"
         On Error Resume Next
         Call shokisetei_Click(Nothing, Nothing)
@@ -712,7 +712,7 @@ Partial Public Class Form1
         Call kanshapeta_Button55566_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem58_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem58_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem58.Click
         '　つけたペタ100名分"
         On Error Resume Next
         Call shokisetei_Click(Nothing, Nothing)
@@ -725,7 +725,7 @@ Partial Public Class Form1
         Call kanshapeta_Button55566_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem56_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem56_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem56.Click
         '　つけたペタ200名分"
         On Error Resume Next
         Call shokisetei_Click(Nothing, Nothing)
@@ -738,7 +738,7 @@ Partial Public Class Form1
         Call kanshapeta_Button55566_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem55_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem55_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem55.Click
         '　つけたペタ300名分"
         On Error Resume Next
         Call shokisetei_Click(Nothing, Nothing)
@@ -751,7 +751,7 @@ Partial Public Class Form1
         Call kanshapeta_Button55566_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem54_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem54_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem54.Click
         '　つけたペタ400名分"
         On Error Resume Next
         Call shokisetei_Click(Nothing, Nothing)
@@ -764,7 +764,7 @@ Partial Public Class Form1
         Call kanshapeta_Button55566_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem63_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem63_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem63.Click
         '　つけたペタ500名分"
         On Error Resume Next
         Call shokisetei_Click(Nothing, Nothing)
@@ -778,42 +778,42 @@ Partial Public Class Form1
     End Sub
 
     '########################################################################################################################
-    Private Sub アメンバーに承認した人にペタToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub アメンバーに承認した人にペタToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles アメンバーに承認した人にペタToolStripMenuItem.Click
         On Error Resume Next
         Call ToolStripMenuItem43_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub アメンバーに申請した人にペタToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub アメンバーに申請した人にペタToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles アメンバーに申請した人にペタToolStripMenuItem.Click
         On Error Resume Next
         Call ToolStripMenuItem44_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub あなたの読者にペタToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub あなたの読者にペタToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles あなたの読者にペタToolStripMenuItem.Click
         On Error Resume Next
         Call 自分の読者リストToolStripMenuItem_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub 読者になったブログにペタToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 読者になったブログにペタToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 読者になったブログにペタToolStripMenuItem.Click
         On Error Resume Next
         Call 読者になったブログ一覧ペタToolStripMenuItem_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub もう一度ペタペタ帳１ページ２０名分ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub もう一度ペタペタ帳１ページ２０名分ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles もう一度ペタペタ帳１ページ２０名分ToolStripMenuItem.Click
         On Error Resume Next
         Call ToolStripMenuItem62_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub もう一度ペタペタ帳２ページ４０名分ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub もう一度ペタペタ帳２ページ４０名分ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles もう一度ペタペタ帳２ページ４０名分ToolStripMenuItem.Click
         On Error Resume Next
         Call ToolStripMenuItem61_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub もう一度ペタペタ帳３ページ６０名分ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub もう一度ペタペタ帳３ページ６０名分ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles もう一度ペタペタ帳３ページ６０名分ToolStripMenuItem.Click
         On Error Resume Next
         Call ToolStripMenuItem60_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub もう一度ペタペタ帳４ページ８０名分ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub もう一度ペタペタ帳４ページ８０名分ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles もう一度ペタペタ帳４ページ８０名分ToolStripMenuItem.Click
         On Error Resume Next
         Call ToolStripMenuItem59_Click(Nothing, Nothing)
     End Sub

@@ -250,7 +250,7 @@ Partial Public Class Form1
         svDTmyString = Regex.Replace(DTmyString222, "<li class=""last""><a href=""http://pigg.ameba.jp/\?targetAmebaId=.*"" target=""_blank"">ピグの部屋</a></li>\n</ul>\n<p class=""dateTxt"">.*時.*分\n</p>\n<p class=""deleteIcon"">\n<a href=""#"" onclick=""removeBox\(this, '", "")
 
         Dim savegemini111 As StreamWriter
-        savegemini111 = New StreamWriter("C:\v15fy475ny\全削除暗号.txt", False, Text.Encoding.GetEncoding(65001))
+        savegemini111 = New StreamWriter("C:\v15fy475ny\全削除暗号.txt", False, System.Text.Encoding.GetEncoding(65001))
         savegemini111.Write(svDTmyString)
         savegemini111.Close()
 
@@ -264,7 +264,7 @@ Partial Public Class Form1
         svDTmyString11 = Regex.Replace(DTmyString11, "', .*, '" & 全削除種類 & "', '.*'\)", "")
 
         Dim savegemini122 As StreamWriter
-        savegemini122 = New StreamWriter("C:\v15fy475ny\全削除暗号.txt", False, Text.Encoding.GetEncoding(65001))
+        savegemini122 = New StreamWriter("C:\v15fy475ny\全削除暗号.txt", False, System.Text.Encoding.GetEncoding(65001))
         savegemini122.Write(svDTmyString11)
         savegemini122.Close()
 
@@ -275,7 +275,7 @@ Partial Public Class Form1
         svDTmyString11314 = Regex.Replace(DTmyString222, "<li class=""last""><a href=""http://pigg.ameba.jp/\?targetAmebaId=.*"" target=""_blank"">ピグの部屋</a></li>\n</ul>\n<p class=""dateTxt"">.*時.*分\n</p>\n<p class=""deleteIcon"">\n<a href=""#"" onclick=""removeBox\(this, '.*?', ", "")
 
         Dim savegemini122314 As StreamWriter
-        savegemini122314 = New StreamWriter("C:\v15fy475ny\全削除ページ.txt", False, Text.Encoding.GetEncoding(65001))
+        savegemini122314 = New StreamWriter("C:\v15fy475ny\全削除ページ.txt", False, System.Text.Encoding.GetEncoding(65001))
         savegemini122314.Write(svDTmyString11314)
         savegemini122314.Close()
 
@@ -288,7 +288,7 @@ Partial Public Class Form1
         svDTmyString12314 = Regex.Replace(DTmyString12314, ", '" & 全削除種類 & "', '.*'\)", "")
 
         Dim savegemini123141 As StreamWriter
-        savegemini123141 = New StreamWriter("C:\v15fy475ny\全削除ページ.txt", False, Text.Encoding.GetEncoding(65001))
+        savegemini123141 = New StreamWriter("C:\v15fy475ny\全削除ページ.txt", False, System.Text.Encoding.GetEncoding(65001))
         savegemini123141.Write(svDTmyString12314)
         savegemini123141.Close()
 
@@ -299,7 +299,7 @@ Partial Public Class Form1
         svDTmyString1234 = Regex.Replace(DTmyString222, "<li class=""last""><a href=""http://pigg.ameba.jp/\?targetAmebaId=", "")
 
         Dim savegemini As StreamWriter
-        savegemini = New StreamWriter("C:\v15fy475ny\全削除ＩＤ.txt", False, Text.Encoding.GetEncoding(65001))
+        savegemini = New StreamWriter("C:\v15fy475ny\全削除ＩＤ.txt", False, System.Text.Encoding.GetEncoding(65001))
         savegemini.Write(svDTmyString1234)
         savegemini.Close()
 
@@ -312,7 +312,7 @@ Partial Public Class Form1
         svDTmyString1 = Regex.Replace(DTmyString1, """ target=""_blank"">ピグの部屋</a></li>\n</ul>\n<p class=""dateTxt"">.*時.*分\n</p>\n<p class=""deleteIcon"">\n<a href=""#"" onclick=""removeBox\(this, '.*', .*, '" & 全削除種類 & "', '.*'\)", "")
 
         Dim savegemini11 As StreamWriter
-        savegemini11 = New StreamWriter("C:\v15fy475ny\全削除ＩＤ.txt", False, Text.Encoding.GetEncoding(65001))
+        savegemini11 = New StreamWriter("C:\v15fy475ny\全削除ＩＤ.txt", False, System.Text.Encoding.GetEncoding(65001))
         savegemini11.Write(svDTmyString1)
         savegemini11.Close()
 
@@ -322,7 +322,7 @@ Partial Public Class Form1
         svDTmyString1abc = Regex.Replace(DTmyString222, "<li class=""last""><a href=""http://pigg.ameba.jp/\?targetAmebaId=.*"" target=""_blank"">ピグの部屋</a></li>\n</ul>\n<p class=""dateTxt"">.*時.*分\n</p>\n<p class=""deleteIcon"">\n<a href=""#"" onclick=""removeBox\(this, '.*', .*, '" & 全削除種類 & "', '", "")
 
         Dim saveabc As StreamWriter
-        saveabc = New StreamWriter("C:\v15fy475ny\グルっぽ抽出.txt", False, Text.Encoding.GetEncoding(65001))
+        saveabc = New StreamWriter("C:\v15fy475ny\グルっぽ抽出.txt", False, System.Text.Encoding.GetEncoding(65001))
         saveabc.Write(svDTmyString1abc)
         saveabc.Close()
 
@@ -335,7 +335,7 @@ Partial Public Class Form1
         svDTmyStringabc = Regex.Replace(DTmyStringabc, "'\)", "")
 
         Dim saveabc222 As StreamWriter
-        saveabc222 = New StreamWriter("C:\v15fy475ny\グルっぽ抽出.txt", False, Text.Encoding.GetEncoding(65001))
+        saveabc222 = New StreamWriter("C:\v15fy475ny\グルっぽ抽出.txt", False, System.Text.Encoding.GetEncoding(65001))
         saveabc222.Write(svDTmyStringabc)
         saveabc222.Close()
 
@@ -627,7 +627,7 @@ Partial Public Class Form1
         svDTmyString = Regex.Replace(DTmyString222, "<li class=""last""><a href=""http://pigg.ameba.jp/\?targetAmebaId=.*"" target=""_blank"">ピグの部屋</a></li>\n</ul>\n<p class=""dateTxt"">.*時.*分\n</p>\n<p class=""deleteIcon"">\n<a href=""#"" onclick=""removeBox\(this, '", "")
 
         Dim savegemini111 As StreamWriter
-        savegemini111 = New StreamWriter("C:\v15fy475ny\全削除暗号.txt", False, Text.Encoding.GetEncoding(65001))
+        savegemini111 = New StreamWriter("C:\v15fy475ny\全削除暗号.txt", False, System.Text.Encoding.GetEncoding(65001))
         savegemini111.Write(svDTmyString)
         savegemini111.Close()
 
@@ -641,7 +641,7 @@ Partial Public Class Form1
         svDTmyString11 = Regex.Replace(DTmyString11, "', .*, '" & 全削除種類 & "',", "")
 
         Dim savegemini122 As StreamWriter
-        savegemini122 = New StreamWriter("C:\v15fy475ny\全削除暗号.txt", False, Text.Encoding.GetEncoding(65001))
+        savegemini122 = New StreamWriter("C:\v15fy475ny\全削除暗号.txt", False, System.Text.Encoding.GetEncoding(65001))
         savegemini122.Write(svDTmyString11)
         savegemini122.Close()
 
@@ -650,7 +650,7 @@ Partial Public Class Form1
         svDTmyString11314 = Regex.Replace(DTmyString222, "<li class=""last""><a href=""http://pigg.ameba.jp/\?targetAmebaId=.*"" target=""_blank"">ピグの部屋</a></li>\n</ul>\n<p class=""dateTxt"">.*時.*分\n</p>\n<p class=""deleteIcon"">\n<a href=""#"" onclick=""removeBox\(this, '.*', ", "")
 
         Dim savegemini122314 As StreamWriter
-        savegemini122314 = New StreamWriter("C:\v15fy475ny\全削除ページ.txt", False, Text.Encoding.GetEncoding(65001))
+        savegemini122314 = New StreamWriter("C:\v15fy475ny\全削除ページ.txt", False, System.Text.Encoding.GetEncoding(65001))
         savegemini122314.Write(svDTmyString11314)
         savegemini122314.Close()
 
@@ -664,7 +664,7 @@ Partial Public Class Form1
         svDTmyString12314 = Regex.Replace(DTmyString12314, ", '" & 全削除種類 & "',", "")
 
         Dim savegemini123141 As StreamWriter
-        savegemini123141 = New StreamWriter("C:\v15fy475ny\全削除ページ.txt", False, Text.Encoding.GetEncoding(65001))
+        savegemini123141 = New StreamWriter("C:\v15fy475ny\全削除ページ.txt", False, System.Text.Encoding.GetEncoding(65001))
         savegemini123141.Write(svDTmyString12314)
         savegemini123141.Close()
 
@@ -673,7 +673,7 @@ Partial Public Class Form1
         svDTmyString1234 = Regex.Replace(DTmyString222, "<li class=""last""><a href=""http://pigg.ameba.jp/\?targetAmebaId=", "")
 
         Dim savegemini As StreamWriter
-        savegemini = New StreamWriter("C:\v15fy475ny\全削除ＩＤ.txt", False, Text.Encoding.GetEncoding(65001))
+        savegemini = New StreamWriter("C:\v15fy475ny\全削除ＩＤ.txt", False, System.Text.Encoding.GetEncoding(65001))
         savegemini.Write(svDTmyString1234)
         savegemini.Close()
 
@@ -685,7 +685,7 @@ Partial Public Class Form1
         svDTmyString1 = Regex.Replace(DTmyString1, """ target=""_blank"">ピグの部屋</a></li>\n</ul>\n<p class=""dateTxt"">.*時.*分\n</p>\n<p class=""deleteIcon"">\n<a href=""#"" onclick=""removeBox\(this, '.*', .*, '" & 全削除種類 & "',", "")
 
         Dim savegemini11 As StreamWriter
-        savegemini11 = New StreamWriter("C:\v15fy475ny\全削除ＩＤ.txt", False, Text.Encoding.GetEncoding(65001))
+        savegemini11 = New StreamWriter("C:\v15fy475ny\全削除ＩＤ.txt", False, System.Text.Encoding.GetEncoding(65001))
         savegemini11.Write(svDTmyString1)
         savegemini11.Close()
 

@@ -440,15 +440,15 @@ Partial Public Class Form1
             Throughtime3_Click(Nothing, Nothing)
 
             'ファイルに書き出す。上書きはOFFで。
-            Dim WritefileName As String = "C:\v15fy475ny\lm3vpbz58t.txt"
-            Dim Writeenc As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
+            Dim WritefileNamePage As String = "C:\v15fy475ny\lm3vpbz58t.txt"
+            Dim WriteencPage As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
             ' Append mode adds each page after the previous ones, so the work file must hold
             ' nothing from an earlier run.
-            Dim sw As New System.IO.StreamWriter(WritefileName, True, Writeenc)
+            Dim swPage As New System.IO.StreamWriter(WritefileNamePage, True, WriteencPage)
             '書き込む
-            sw.Write(html)
+            swPage.Write(html)
             '閉じる
-            sw.Close()
+            swPage.Close()
 
         Next
 
@@ -553,32 +553,32 @@ Partial Public Class Form1
 
             WebBrowser4.DocumentStream.Read(buffer, 0, WebBrowser4.DocumentStream.Length)
 
-            Dim strResult As String = System.Text.Encoding.GetEncoding(WebBrowser4.Document.Encoding).GetString(buffer)
+            Dim strResultPage As String = System.Text.Encoding.GetEncoding(WebBrowser4.Document.Encoding).GetString(buffer)
 
             ' A 次へ link means more pages follow. The page is appended and the loop continues.
-            If Regex.IsMatch(strResult, "class=""right"">次へ</a>", RegexOptions.ECMAScript) = True Then
+            If Regex.IsMatch(strResultPage, "class=""right"">次へ</a>", RegexOptions.ECMAScript) = True Then
 
                 'ファイルに書き出す。上書きはOFFで。
-                Dim WritefileName As String = "C:\v15fy475ny\lm3vpbz58t.txt"
-                Dim Writeenc As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
-                Dim sw As New System.IO.StreamWriter(WritefileName, True, Writeenc)
+                Dim WritefileNamePage As String = "C:\v15fy475ny\lm3vpbz58t.txt"
+                Dim WriteencPage As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
+                Dim swPage As New System.IO.StreamWriter(WritefileNamePage, True, WriteencPage)
                 '書き込む
-                sw.Write(strResult)
+                swPage.Write(strResultPage)
                 '閉じる
-                sw.Close()
+                swPage.Close()
             Else
 
                 ' Setting h to the upper bound makes Next step it past 1000, so the loop ends
                 ' after this page. The page is still appended below.
                 h = 1000
                 'ファイルに書き出す。上書きはOFFで。
-                Dim WritefileName As String = "C:\v15fy475ny\lm3vpbz58t.txt"
-                Dim Writeenc As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
-                Dim sw As New System.IO.StreamWriter(WritefileName, True, Writeenc)
+                Dim WritefileNamePage As String = "C:\v15fy475ny\lm3vpbz58t.txt"
+                Dim WriteencPage As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
+                Dim swPage As New System.IO.StreamWriter(WritefileNamePage, True, WriteencPage)
                 '書き込む
-                sw.Write(strResult)
+                swPage.Write(strResultPage)
                 '閉じる
-                sw.Close()
+                swPage.Close()
             End If
         Next
 
@@ -675,29 +675,29 @@ Partial Public Class Form1
 
             WebBrowser4.DocumentStream.Read(buffer, 0, WebBrowser4.DocumentStream.Length)
 
-            Dim strResult As String = System.Text.Encoding.GetEncoding(WebBrowser4.Document.Encoding).GetString(buffer)
+            Dim strResultPage As String = System.Text.Encoding.GetEncoding(WebBrowser4.Document.Encoding).GetString(buffer)
 
-            If Regex.IsMatch(strResult, "class=""right"">次へ</a>", RegexOptions.ECMAScript) = True Then
+            If Regex.IsMatch(strResultPage, "class=""right"">次へ</a>", RegexOptions.ECMAScript) = True Then
 
                 'ファイルに書き出す。上書きはOFFで。
-                Dim WritefileName As String = "C:\v15fy475ny\lm3vpbz58t.txt"
-                Dim Writeenc As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
-                Dim sw As New System.IO.StreamWriter(WritefileName, True, Writeenc)
+                Dim WritefileNamePage As String = "C:\v15fy475ny\lm3vpbz58t.txt"
+                Dim WriteencPage As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
+                Dim swPage As New System.IO.StreamWriter(WritefileNamePage, True, WriteencPage)
                 '書き込む
-                sw.Write(strResult)
+                swPage.Write(strResultPage)
                 '閉じる
-                sw.Close()
+                swPage.Close()
             Else
                 ' Ends the loop after this page, as in dokushapeta_Button555_Click.
                 h = 1000
                 'ファイルに書き出す。上書きはOFFで。
-                Dim WritefileName As String = "C:\v15fy475ny\lm3vpbz58t.txt"
-                Dim Writeenc As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
-                Dim sw As New System.IO.StreamWriter(WritefileName, True, Writeenc)
+                Dim WritefileNamePage As String = "C:\v15fy475ny\lm3vpbz58t.txt"
+                Dim WriteencPage As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
+                Dim swPage As New System.IO.StreamWriter(WritefileNamePage, True, WriteencPage)
                 '書き込む
-                sw.Write(strResult)
+                swPage.Write(strResultPage)
                 '閉じる
-                sw.Close()
+                swPage.Close()
             End If
         Next
 
@@ -1112,13 +1112,13 @@ Partial Public Class Form1
             Throughtime3_Click(Nothing, Nothing)
 
             'ファイルに書き出す。上書きはOFFで。
-            Dim WritefileName As String = "C:\v15fy475ny\lm3vpbz58t.txt"
-            Dim Writeenc As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
-            Dim sw As New System.IO.StreamWriter(WritefileName, True, Writeenc)
+            Dim WritefileNamePage As String = "C:\v15fy475ny\lm3vpbz58t.txt"
+            Dim WriteencPage As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
+            Dim swPage As New System.IO.StreamWriter(WritefileNamePage, True, WriteencPage)
             '書き込む
-            sw.Write(html)
+            swPage.Write(html)
             '閉じる
-            sw.Close()
+            swPage.Close()
 
         Next
 
@@ -1206,13 +1206,13 @@ Partial Public Class Form1
             Throughtime3_Click(Nothing, Nothing)
 
             'ファイルに書き出す。上書きはOFFで。
-            Dim WritefileName As String = "C:\v15fy475ny\lm3vpbz58t.txt"
-            Dim Writeenc As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
-            Dim sw As New System.IO.StreamWriter(WritefileName, True, Writeenc)
+            Dim WritefileNamePage As String = "C:\v15fy475ny\lm3vpbz58t.txt"
+            Dim WriteencPage As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
+            Dim swPage As New System.IO.StreamWriter(WritefileNamePage, True, WriteencPage)
             '書き込む
-            sw.Write(html)
+            swPage.Write(html)
             '閉じる
-            sw.Close()
+            swPage.Close()
 
         Next
 

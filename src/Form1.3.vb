@@ -205,7 +205,7 @@ Partial Public Class Form1
         wf30.Write(strju92)
         wf30.Close()
     End Sub
-    Private Sub ToolStripButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton21.Click
         On Error Resume Next
         ' Show opens the form's default instance without blocking, so this returns at once.
         My.Forms.jyogaishori1.Show()
@@ -214,11 +214,11 @@ Partial Public Class Form1
         On Error Resume Next
 
     End Sub
-    Private Sub ペタ除外者リストToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ペタ除外者リストToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ペタ除外者リストToolStripMenuItem.Click
         On Error Resume Next
         ToolStripButton21_Click(Nothing, Nothing)
     End Sub
-    Private Sub ダメ女ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ダメ女ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ダメ女ランキング１５００位ToolStripMenuItem.Click
         ' Every genre menu item below follows these same steps. Only the output file name and the
         ' genreCode in the URL differ.
         On Error Resume Next
@@ -234,7 +234,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 小悪魔ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 小悪魔ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 小悪魔ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -245,7 +245,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 腐女子ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 腐女子ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 腐女子ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -256,7 +256,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 独身貴族ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 独身貴族ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 独身貴族ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -267,7 +267,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ひとりもんランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ひとりもんランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ひとりもんランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -278,7 +278,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub バツイチランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub バツイチランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles バツイチランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -289,7 +289,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 自由人ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 自由人ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 自由人ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -300,7 +300,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub メガネランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub メガネランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles メガネランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -311,7 +311,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ろくでなしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ろくでなしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ろくでなしランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -322,7 +322,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ヒゲランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ヒゲランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ヒゲランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -333,7 +333,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ヲタクランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ヲタクランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ヲタクランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -344,7 +344,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub のんだくれランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub のんだくれランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles のんだくれランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -355,7 +355,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ほろよいランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ほろよいランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ほろよいランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -366,7 +366,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub へべれけランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub へべれけランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles へべれけランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -377,7 +377,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ひとでなしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ひとでなしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ひとでなしランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -388,7 +388,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub あらくれランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub あらくれランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles あらくれランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -399,7 +399,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub メタボランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub メタボランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles メタボランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -410,7 +410,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 脱メタボランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 脱メタボランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 脱メタボランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -421,7 +421,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ツンデレランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ツンデレランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ツンデレランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -432,7 +432,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub LGBTランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LGBTランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LGBTランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -443,7 +443,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ニューハーフランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ニューハーフランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ニューハーフランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -454,7 +454,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub アウトローランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub アウトローランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles アウトローランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -465,7 +465,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ハードボイルドランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ハードボイルドランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ハードボイルドランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -476,7 +476,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 元ギャル元ヤンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 元ギャル元ヤンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 元ギャル元ヤンランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -487,7 +487,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub セレブランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub セレブランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles セレブランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -498,7 +498,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 美容コスメジャンル１４００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 美容コスメジャンル１４００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 美容コスメジャンル１４００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -509,7 +509,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 健康ダイエットジャンル３１００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 健康ダイエットジャンル３１００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 健康ダイエットジャンル３１００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -520,7 +520,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 出産子育てジャンル９０００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 出産子育てジャンル９０００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 出産子育てジャンル９０００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -531,7 +531,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 料理食べ物ジャンル３７００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 料理食べ物ジャンル３７００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 料理食べ物ジャンル３７００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -542,7 +542,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ドリンクお酒ジャンル９００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ドリンクお酒ジャンル９００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ドリンクお酒ジャンル９００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -553,7 +553,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 生活インテリアジャンル６３００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 生活インテリアジャンル６３００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 生活インテリアジャンル６３００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -564,7 +564,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ペットジャンル３６００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ペットジャンル３６００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ペットジャンル３６００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -575,7 +575,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 園芸ジャンル１５００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 園芸ジャンル１５００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 園芸ジャンル１５００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -586,7 +586,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 趣味ゲームジャンル６８００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 趣味ゲームジャンル６８００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 趣味ゲームジャンル６８００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -597,7 +597,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 映画ＴＶジャンル１６００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 映画ＴＶジャンル１６００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 映画ＴＶジャンル１６００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -608,7 +608,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 音楽ジャンル２４００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 音楽ジャンル２４００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 音楽ジャンル２４００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -619,7 +619,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 旅行海外情報ジャンル３２００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 旅行海外情報ジャンル３２００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 旅行海外情報ジャンル３２００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -630,7 +630,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 読書コミックジャンル２１００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 読書コミックジャンル２１００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 読書コミックジャンル２１００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -641,7 +641,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub パソコン家電ジャンル１０００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub パソコン家電ジャンル１０００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles パソコン家電ジャンル１０００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -652,7 +652,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub アウトドア釣りジャンル１４００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub アウトドア釣りジャンル１４００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles アウトドア釣りジャンル１４００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -663,7 +663,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub スポーツジャンル２８００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub スポーツジャンル２８００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles スポーツジャンル２８００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -674,7 +674,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 車バイクジャンル１４００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 車バイクジャンル１４００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 車バイクジャンル１４００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -685,7 +685,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 自己満ブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 自己満ブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 自己満ブログランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -696,7 +696,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ジコチューブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ジコチューブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ジコチューブログランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -707,7 +707,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub くだらないブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub くだらないブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles くだらないブログランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)
@@ -718,7 +718,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub つれづれブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub つれづれブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles つれづれブログランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         '念の為の初期化
         shokisetei_Click(Nothing, Nothing)

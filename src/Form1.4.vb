@@ -13,7 +13,7 @@ Partial Public Class Form1
     ''' differing only in the file name and the genreCode value: reset the screen, run the load and
     ''' label steps, set Path and datadownload, then start collecting.
     ''' </summary>
-    Private Sub 前向きブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 前向きブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 前向きブログランキング１５００位ToolStripMenuItem.Click
 
         ' With Resume Next, an error in any step below is skipped and the following line still
         ' runs. Button555_Click is therefore reached even if one of the earlier steps threw.
@@ -38,7 +38,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub とほほブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub とほほブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles とほほブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -51,7 +51,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ウキウキブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ウキウキブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ウキウキブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -64,7 +64,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ワクワクブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ワクワクブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ワクワクブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -77,7 +77,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ゴーゴーブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ゴーゴーブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ゴーゴーブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -90,7 +90,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub おてんばブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub おてんばブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles おてんばブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -103,7 +103,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ハツラツブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ハツラツブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ハツラツブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -116,7 +116,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub カラフルブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub カラフルブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles カラフルブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -129,7 +129,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 爆発ブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 爆発ブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 爆発ブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -142,7 +142,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub どんぞこブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub どんぞこブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles どんぞこブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -155,7 +155,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 崖っぷちブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 崖っぷちブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 崖っぷちブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -168,7 +168,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 山アリ谷ありブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 山アリ谷ありブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 山アリ谷ありブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -181,7 +181,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 人生これからブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 人生これからブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 人生これからブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -194,7 +194,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 折り返しブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 折り返しブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 折り返しブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -207,7 +207,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub モラトリアムブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub モラトリアムブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles モラトリアムブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -220,7 +220,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 夢見がちブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 夢見がちブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 夢見がちブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -233,7 +233,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 女子力アップブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 女子力アップブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 女子力アップブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -246,7 +246,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub チャレンジブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub チャレンジブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles チャレンジブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -259,7 +259,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 奮闘記ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 奮闘記ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 奮闘記ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -272,7 +272,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ド根性ブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ド根性ブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ド根性ブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -285,7 +285,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 日々是精進ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 日々是精進ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 日々是精進ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -304,7 +304,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This numbered menu item handles the michinori genre and uses the 夢への道のり ID file.
     ''' </summary>
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
 
         On Error Resume Next
 
@@ -321,7 +321,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This numbered menu item handles the dokuzetsu genre and uses the 毒舌 ID file.
     ''' </summary>
-    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
 
         On Error Resume Next
 
@@ -337,7 +337,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This numbered menu item handles the guchi genre and uses the グチ ID file.
     ''' </summary>
-    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
 
         On Error Resume Next
 
@@ -353,7 +353,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' This numbered menu item handles the yoboyobo genre and uses the よぼよぼ ID file.
     ''' </summary>
-    Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
 
         On Error Resume Next
 
@@ -368,7 +368,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub イケメンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub イケメンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles イケメンランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -381,7 +381,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ミーハーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ミーハーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ミーハーランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -394,7 +394,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ネクラランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ネクラランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ネクラランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -407,7 +407,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub めんどくさがりやランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub めんどくさがりやランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles めんどくさがりやランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -420,7 +420,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ネガティ部ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ネガティ部ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ネガティ部ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -435,7 +435,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub 小学生ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 小学生ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 小学生ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -448,7 +448,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 中学生ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 中学生ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 中学生ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -461,7 +461,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 高校生ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 高校生ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 高校生ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -474,7 +474,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 大学生ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 大学生ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 大学生ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -487,7 +487,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 平成生まれランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 平成生まれランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 平成生まれランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -500,7 +500,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub アラサーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub アラサーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles アラサーランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -513,7 +513,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub アラフォーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub アラフォーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles アラフォーランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -526,7 +526,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub アラフィフランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub アラフィフランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles アラフィフランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -539,7 +539,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub オヤジランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub オヤジランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles オヤジランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -552,7 +552,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 団塊世代ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 団塊世代ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 団塊世代ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -565,7 +565,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub シニアライフランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub シニアライフランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles シニアライフランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -578,7 +578,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 受験生ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 受験生ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 受験生ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -591,7 +591,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub OLランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OLランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OLランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -604,7 +604,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 地味OLランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 地味OLランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 地味OLランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -617,7 +617,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub のんびりOLランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub のんびりOLランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles のんびりOLランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -630,7 +630,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ぐうたらOLランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ぐうたらOLランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ぐうたらOLランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -643,7 +643,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ちびっこOLランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ちびっこOLランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ちびっこOLランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -656,7 +656,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub キャリアウーマンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub キャリアウーマンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles キャリアウーマンランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -671,7 +671,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub サラリーマンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub サラリーマンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles サラリーマンランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -683,7 +683,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ダメリーマンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ダメリーマンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ダメリーマンランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -696,7 +696,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 平凡サラリーマンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 平凡サラリーマンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 平凡サラリーマンランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -709,7 +709,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 真面目サラリーマンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 真面目サラリーマンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 真面目サラリーマンランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -724,7 +724,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub 新社会人ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 新社会人ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新社会人ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -737,7 +737,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 社長ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 社長ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 社長ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -750,7 +750,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub エグゼクティブランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub エグゼクティブランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles エグゼクティブランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -763,7 +763,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 営業マンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 営業マンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 営業マンランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -776,7 +776,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub ビジネスランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ビジネスランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ビジネスランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -789,7 +789,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 会社経営ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 会社経営ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 会社経営ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -802,7 +802,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
 
     End Sub
-    Private Sub 起業ベンチャーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 起業ベンチャーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 起業ベンチャーランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -820,7 +820,7 @@ Partial Public Class Form1
 
 
 
-    Private Sub クリエイターランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub クリエイターランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles クリエイターランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 

@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' AddHandler. Every handler keeps the same order: reset, reload, the Label22 step, set the
     ''' genre's file and URL, then run Button555_Click.
     ''' </summary>
-    Private Sub エンジニアランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub エンジニアランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles エンジニアランキング１５００位ToolStripMenuItem.Click
         ' With On Error Resume Next, a failure in any call below is dropped and the next statement
         ' still runs. Button555_Click can therefore be reached even when the reset or reload
         ' stopped part way. Err stays set, and this method shows the user nothing about the
@@ -46,7 +46,7 @@ Partial Public Class Form1
     ''' This handler has the same order and error handling as the engineer handler; only the file
     ''' name and genreCode differ.
     ''' </summary>
-    Private Sub コンサルタントランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub コンサルタントランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles コンサルタントランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -58,7 +58,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 広報ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 広報ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 広報ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -70,7 +70,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 人事ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 人事ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 人事ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -82,7 +82,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 広告マーケティングランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 広告マーケティングランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 広告マーケティングランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -96,7 +96,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 先生ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 先生ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 先生ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -108,7 +108,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 公務員ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 公務員ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 公務員ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -120,7 +120,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub アルバイトランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub アルバイトランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles アルバイトランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -132,7 +132,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub ニートランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ニートランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ニートランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -144,7 +144,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 転職ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 転職ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 転職ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -156,7 +156,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 就職活動ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 就職活動ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 就職活動ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -168,7 +168,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub MBAランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MBAランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MBAランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -180,7 +180,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 漫画家イラストレーターランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 漫画家イラストレーターランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 漫画家イラストレーターランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -192,7 +192,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 主婦ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 主婦ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 主婦ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -204,7 +204,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 子育てブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 子育てブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 子育てブログランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -216,7 +216,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 新米主婦ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 新米主婦ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新米主婦ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -230,7 +230,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 新米ママランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 新米ママランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新米ママランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -242,7 +242,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub ワーキングマザーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ワーキングマザーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ワーキングマザーランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -254,7 +254,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub プレママランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub プレママランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles プレママランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -266,7 +266,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub ベビ待ちランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ベビ待ちランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ベビ待ちランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -278,7 +278,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 結婚準備ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 結婚準備ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 結婚準備ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -290,7 +290,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 結婚生活ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 結婚生活ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 結婚生活ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -302,7 +302,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 国際結婚ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 国際結婚ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 国際結婚ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -314,7 +314,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 妊娠出産ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 妊娠出産ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 妊娠出産ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -326,7 +326,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 婚活ブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 婚活ブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 婚活ブログランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -338,7 +338,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 子育てパパランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 子育てパパランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 子育てパパランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -350,7 +350,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 食べ歩きランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 食べ歩きランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 食べ歩きランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -362,7 +362,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub モグモグブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub モグモグブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles モグモグブログランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -374,7 +374,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 料理レシピランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 料理レシピランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 料理レシピランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -386,7 +386,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub お酒ワインランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub お酒ワインランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles お酒ワインランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -398,7 +398,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub スイーツランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub スイーツランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles スイーツランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -410,7 +410,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub B級グルメランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub B級グルメランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B級グルメランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -422,7 +422,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub カレーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub カレーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles カレーランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -434,7 +434,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub ラーメンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ラーメンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ラーメンランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -446,7 +446,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub OLランチランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OLランチランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OLランチランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -458,7 +458,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub カフェランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub カフェランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles カフェランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -470,7 +470,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub おうちゴハンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub おうちゴハンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles おうちゴハンランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -482,7 +482,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub お弁当ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub お弁当ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles お弁当ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -494,7 +494,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub パンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub パンランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles パンランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -506,7 +506,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub ネイルランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ネイルランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ネイルランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -518,7 +518,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub ビューティーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ビューティーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ビューティーランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -530,7 +530,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub ダイエットランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ダイエットランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ダイエットランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -542,7 +542,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub ファッションランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ファッションランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ファッションランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -554,7 +554,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub プチプラランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub プチプラランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles プチプラランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -566,7 +566,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub クラウンジュエルランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub クラウンジュエルランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles クラウンジュエルランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -578,7 +578,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 神戸コレクションランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 神戸コレクションランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 神戸コレクションランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -590,7 +590,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub Pureblogランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Pureblogランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pureblogランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -602,7 +602,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub アロマランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub アロマランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles アロマランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -614,7 +614,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 着物和装ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 着物和装ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 着物和装ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -626,7 +626,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 芸能情報ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 芸能情報ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 芸能情報ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -638,7 +638,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub ゴシップランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ゴシップランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ゴシップランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -650,7 +650,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub ニュース全般ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ニュース全般ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ニュース全般ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -662,7 +662,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub アイドル情報ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub アイドル情報ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles アイドル情報ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -674,7 +674,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 演劇ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 演劇ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 演劇ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -686,7 +686,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub お笑いランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub お笑いランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles お笑いランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -698,7 +698,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 韓流スタードラマランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 韓流スタードラマランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 韓流スタードラマランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -710,7 +710,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 声優ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 声優ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 声優ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -722,7 +722,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub 元芸能人ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 元芸能人ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 元芸能人ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -734,7 +734,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub テレビ出演経験者ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub テレビ出演経験者ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles テレビ出演経験者ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         Call shokisetei_Click(sender, e)
         Call yomikomi_Click(sender, e)
@@ -746,7 +746,7 @@ Partial Public Class Form1
         Call Button555_Click(sender, e)
     End Sub
 
-    Private Sub ネットアイドルランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ネットアイドルランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ネットアイドルランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         Call shokisetei_Click(sender, e)

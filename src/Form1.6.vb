@@ -13,7 +13,7 @@ Partial Public Class Form1
     ''' settings, reload data, run Label22's handler, set Path and datadownload, then start the
     ''' download with Button555_Click.
     ''' </summary>
-    Private Sub 海外ドラマランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 海外ドラマランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 海外ドラマランキング１５００位ToolStripMenuItem.Click
 
         ' After any error, execution goes on with the next statement, so Button555_Click is still
         ' reached even if the reset or reload threw. The same holds in every handler below.
@@ -46,7 +46,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler. The file and genreCode enikki must stay paired.
     ''' </summary>
-    Private Sub 絵日記ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 絵日記ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 絵日記ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -66,7 +66,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode 4koma.
     ''' </summary>
-    Private Sub コマブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub コマブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles コマブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -88,7 +88,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode illust.
     ''' </summary>
-    Private Sub イラストランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub イラストランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles イラストランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -108,7 +108,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode novel.
     ''' </summary>
-    Private Sub 小説ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 小説ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 小説ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -130,7 +130,7 @@ Partial Public Class Form1
     ''' Same steps as the 海外ドラマ handler, for genreCode renai-shosetsu, which is a different genre
     ''' from renai.
     ''' </summary>
-    Private Sub 恋愛小説ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 恋愛小説ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 恋愛小説ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -151,7 +151,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode essay.
     ''' </summary>
-    Private Sub エッセイランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub エッセイランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles エッセイランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -171,7 +171,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode poem.
     ''' </summary>
-    Private Sub ポエムランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ポエムランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ポエムランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -190,7 +190,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode renai.
     ''' </summary>
-    Private Sub 恋愛ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 恋愛ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 恋愛ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -209,7 +209,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode kokusairenai.
     ''' </summary>
-    Private Sub 国際恋愛ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 国際恋愛ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 国際恋愛ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -230,7 +230,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode enkyorirenai.
     ''' </summary>
-    Private Sub 遠距離恋愛ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 遠距離恋愛ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 遠距離恋愛ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -249,7 +249,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode kataomoi.
     ''' </summary>
-    Private Sub 片想いランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 片想いランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 片想いランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -268,7 +268,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode cat.
     ''' </summary>
-    Private Sub 猫ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 猫ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 猫ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -287,7 +287,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode dog.
     ''' </summary>
-    Private Sub 犬ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 犬ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 犬ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -306,7 +306,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode pet.
     ''' </summary>
-    Private Sub ペットランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ペットランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ペットランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -326,7 +326,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode rabbit.
     ''' </summary>
-    Private Sub ウサギランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ウサギランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ウサギランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -346,7 +346,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode tropicalfish.
     ''' </summary>
-    Private Sub 熱帯魚ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 熱帯魚ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 熱帯魚ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -367,7 +367,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode hitori-gurashi.
     ''' </summary>
-    Private Sub 一人暮らしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 一人暮らしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 一人暮らしランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -387,7 +387,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode hutari-gurashi as written.
     ''' </summary>
-    Private Sub 二人暮らしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 二人暮らしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 二人暮らしランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -408,7 +408,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode tokai-gurashi.
     ''' </summary>
-    Private Sub 都会暮らしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 都会暮らしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 都会暮らしランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -428,7 +428,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode inaka-gurashi.
     ''' </summary>
-    Private Sub 田舎暮らしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 田舎暮らしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 田舎暮らしランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -448,7 +448,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode shima-gurashi.
     ''' </summary>
-    Private Sub 島暮らしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 島暮らしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 島暮らしランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -468,7 +468,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode nangoku-gurashi.
     ''' </summary>
-    Private Sub 南国暮らしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 南国暮らしランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 南国暮らしランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -488,7 +488,7 @@ Partial Public Class Form1
     ''' Same steps as the 海外ドラマ handler, for genreCode kaigai-seikatsu, which is a different code
     ''' from kaigai.
     ''' </summary>
-    Private Sub 海外生活ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 海外生活ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 海外生活ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -508,7 +508,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode hourou.
     ''' </summary>
-    Private Sub 放浪ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 放浪ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 放浪ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -528,7 +528,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode ryugaku.
     ''' </summary>
-    Private Sub 留学ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 留学ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 留学ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -548,7 +548,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode travel.
     ''' </summary>
-    Private Sub 旅行ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 旅行ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 旅行ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -568,7 +568,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode early-retire.
     ''' </summary>
-    Private Sub アーリーリタイヤランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub アーリーリタイヤランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles アーリーリタイヤランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -588,7 +588,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode agriculture.
     ''' </summary>
-    Private Sub 農業ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 農業ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 農業ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -608,7 +608,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode lohas.
     ''' </summary>
-    Private Sub ロハスランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ロハスランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ロハスランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -627,7 +627,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode ecolife.
     ''' </summary>
-    Private Sub エコライフランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub エコライフランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles エコライフランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -646,7 +646,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode interior.
     ''' </summary>
-    Private Sub 住まいインテリアランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 住まいインテリアランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 住まいインテリアランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -668,7 +668,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode kenchiku.
     ''' </summary>
-    Private Sub 建物訪問ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 建物訪問ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 建物訪問ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -687,7 +687,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode volunteer.
     ''' </summary>
-    Private Sub ボランティアランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ボランティアランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ボランティアランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -706,7 +706,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode hawaii.
     ''' </summary>
-    Private Sub ハワイランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ハワイランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ハワイランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -725,7 +725,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode health.
     ''' </summary>
-    Private Sub 健康医療ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 健康医療ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 健康医療ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -744,7 +744,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode career.
     ''' </summary>
-    Private Sub 資格キャリアランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 資格キャリアランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 資格キャリアランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -763,7 +763,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode kyoiku.
     ''' </summary>
-    Private Sub 学び教育ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 学び教育ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 学び教育ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -782,7 +782,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode houritsu.
     ''' </summary>
-    Private Sub 法律裁判ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 法律裁判ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 法律裁判ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -801,7 +801,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode money.
     ''' </summary>
-    Private Sub 金融マネーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 金融マネーランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 金融マネーランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -820,7 +820,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode seiji.
     ''' </summary>
-    Private Sub 政治経済ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 政治経済ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 政治経済ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -839,7 +839,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode chiiki.
     ''' </summary>
-    Private Sub 地域情報ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 地域情報ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 地域情報ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -858,7 +858,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode kaigai.
     ''' </summary>
-    Private Sub 海外情報ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 海外情報ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 海外情報ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -877,7 +877,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode osampo.
     ''' </summary>
-    Private Sub お散歩ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub お散歩ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles お散歩ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -895,7 +895,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode odekake.
     ''' </summary>
-    Private Sub お出かけランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub お出かけランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles お出かけランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -916,7 +916,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode shopping.
     ''' </summary>
-    Private Sub お買い物ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub お買い物ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles お買い物ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -936,7 +936,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode camera.
     ''' </summary>
-    Private Sub 写真カメラランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 写真カメラランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 写真カメラランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -955,7 +955,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode shame-blog.
     ''' </summary>
-    Private Sub 写メブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 写メブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 写メブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -974,7 +974,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode photoblog.
     ''' </summary>
-    Private Sub フォトブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub フォトブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles フォトブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -993,7 +993,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode decomeblog.
     ''' </summary>
-    Private Sub デコメブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub デコメブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles デコメブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -1012,7 +1012,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode gamble.
     ''' </summary>
-    Private Sub ギャンブルランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ギャンブルランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ギャンブルランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -1031,7 +1031,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode keiba.
     ''' </summary>
-    Private Sub 競馬ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 競馬ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 競馬ランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -1050,7 +1050,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode pachinko.
     ''' </summary>
-    Private Sub パチンコパチスロランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub パチンコパチスロランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles パチンコパチスロランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -1069,7 +1069,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode outdoor.
     ''' </summary>
-    Private Sub アウトドアランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub アウトドアランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles アウトドアランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -1088,7 +1088,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode fishing.
     ''' </summary>
-    Private Sub 釣りランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 釣りランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 釣りランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -1108,7 +1108,7 @@ Partial Public Class Form1
     ''' Same steps as the 海外ドラマ handler, for genreCode game, which is a different code from
     ''' onlinegame.
     ''' </summary>
-    Private Sub ゲームランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ゲームランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ゲームランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -1127,7 +1127,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode onlinegame.
     ''' </summary>
-    Private Sub オンラインゲームランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub オンラインゲームランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles オンラインゲームランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -1146,7 +1146,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode cosp.
     ''' </summary>
-    Private Sub コスプレランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub コスプレランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles コスプレランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -1165,7 +1165,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode cinema.
     ''' </summary>
-    Private Sub 映画テレビランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 映画テレビランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 映画テレビランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -1184,7 +1184,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same steps as the 海外ドラマ handler, for genreCode manga.
     ''' </summary>
-    Private Sub 漫画アニメランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 漫画アニメランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 漫画アニメランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 

@@ -12,7 +12,7 @@ Partial Public Class Form1
     Public ambloid2 As String
     Public kanshapeta_loop As Integer
 
-    Private Sub 本読書ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 本読書ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 本読書ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -23,7 +23,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub 音楽ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 音楽ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 音楽ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -34,7 +34,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub JPOPランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub JPOPランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles JPOPランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -46,7 +46,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub 洋楽ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 洋楽ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 洋楽ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -57,7 +57,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub V系ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub V系ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles V系ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -68,7 +68,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ハンドメイドランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ハンドメイドランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ハンドメイドランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -79,7 +79,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub 花ガーデニングランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 花ガーデニングランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 花ガーデニングランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -90,7 +90,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub デザインアートランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub デザインアートランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles デザインアートランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -101,7 +101,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub 陶芸ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 陶芸ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 陶芸ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -112,7 +112,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub 神社仏閣仏像ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 神社仏閣仏像ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 神社仏閣仏像ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -123,7 +123,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub テーマパーク遊園地ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub テーマパーク遊園地ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles テーマパーク遊園地ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -134,7 +134,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub 歴史好きランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 歴史好きランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 歴史好きランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -145,7 +145,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub 占いランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 占いランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 占いランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -156,7 +156,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub 温泉ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 温泉ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 温泉ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -167,7 +167,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub 習い事ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 習い事ランキング１５００位ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 習い事ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -178,7 +178,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem8_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem8_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem8.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -189,7 +189,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem9_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem9_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem9.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -200,7 +200,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem10_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem10_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem10.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -211,7 +211,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem11_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem11_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem11.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -222,7 +222,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem12_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem12_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem12.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -233,7 +233,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem13_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem13_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem13.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -244,7 +244,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem14_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem14_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem14.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -255,7 +255,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem15_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem15_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem15.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -266,7 +266,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem16_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem16_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem16.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -277,7 +277,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem17_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem17_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem17.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -288,7 +288,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem18_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem18_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem18.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -299,7 +299,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem19_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem19_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem19.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -310,7 +310,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem20_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem20_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem20.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -321,7 +321,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem21_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem21_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem21.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -332,7 +332,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem22_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem22_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem22.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -343,7 +343,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem23_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem23_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem23.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -354,7 +354,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem24_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem24_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem24.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -365,7 +365,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem25_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem25_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem25.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -376,7 +376,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem26_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem26_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem26.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -387,7 +387,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem27_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem27_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem27.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -398,7 +398,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem28_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem28_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem28.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -409,7 +409,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem29_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem29_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem29.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -420,7 +420,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem30_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem30_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem30.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -431,7 +431,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem31_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem31_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem31.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -442,7 +442,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem32_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem32_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem32.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -453,7 +453,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem33_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem33_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem33.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -464,7 +464,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem34_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem34_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem34.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -475,7 +475,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem35_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem35_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem35.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -486,7 +486,7 @@ Partial Public Class Form1
         Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem36_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem36_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem36.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         yomikomi_Click(Nothing, Nothing)
@@ -516,7 +516,7 @@ Partial Public Class Form1
         datadownload = "http://peta.ameba.jp/p/showSelfPeta.do?pageNo="
     End Sub
 
-    Private Sub 自分の読者リストToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 自分の読者リストToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 自分の読者リストToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         pageyomikomi_Click(Nothing, Nothing)
@@ -528,7 +528,7 @@ Partial Public Class Form1
         dokushapeta_Button555_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub 読者になったブログ一覧ペタToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 読者になったブログ一覧ペタToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 読者になったブログ一覧ペタToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         pageyomikomi_Click(Nothing, Nothing)
@@ -541,7 +541,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub ToolStripMenuItem43_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem43_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem43.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         pageyomikomi_Click(Nothing, Nothing)
@@ -584,7 +584,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem44_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem44_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem44.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
         pageyomikomi_Click(Nothing, Nothing)
@@ -627,7 +627,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem46_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem46_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem46.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
 
@@ -673,7 +673,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem47_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem47_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem47.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
 

@@ -9,7 +9,7 @@ Partial Public Class Form1
     '******************************************************
 
     '【他人の承認してくれたアメンバーＩＤ】を保存=======================================
-    Private Sub ToolStripMenuItem48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem48.Click
         ' Any failing statement is skipped and the next one runs. For example, a missing page
         ' leaves source1 and the fields with their earlier values.
         On Error Resume Next
@@ -76,7 +76,7 @@ Partial Public Class Form1
 
 
     '【日びのできごとランキング】を保存
-    Private Sub 日びのできごとランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 日びのできごとランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 日びのできごとランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -97,7 +97,7 @@ Partial Public Class Form1
     '=========================================================================================
     '【ひとことブログランキング】を保存=======================================
 
-    Private Sub ひとことブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ひとことブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ひとことブログランキング１５００位ToolStripMenuItem.Click
 
         On Error Resume Next
 
@@ -115,7 +115,7 @@ Partial Public Class Form1
 
     '【自虐ネタランキング】を保存=======================================
 
-    Private Sub 自虐ネタランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 自虐ネタランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 自虐ネタランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -132,7 +132,7 @@ Partial Public Class Form1
 
     '【たわごとランキング】を保存=======================================
 
-    Private Sub たわごとランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub たわごとランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles たわごとランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -149,7 +149,7 @@ Partial Public Class Form1
 
     '【ひとりごとランキング】を保存=======================================
 
-    Private Sub ひとりごとランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ひとりごとランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ひとりごとランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -166,7 +166,7 @@ Partial Public Class Form1
 
     '【観察ブログランキング】を保存=======================================
 
-    Private Sub 観察ブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 観察ブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 観察ブログランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -183,7 +183,7 @@ Partial Public Class Form1
 
     '【妄想ブログランキング】を保存=======================================
 
-    Private Sub 妄想ブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 妄想ブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 妄想ブログランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -200,7 +200,7 @@ Partial Public Class Form1
 
     '【書籍化ブログランキング】を保存=======================================
 
-    Private Sub 書籍化ブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 書籍化ブログランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 書籍化ブログランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -217,7 +217,7 @@ Partial Public Class Form1
 
     '【自叙伝ランキング】を保存=======================================
 
-    Private Sub 自叙伝ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 自叙伝ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 自叙伝ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -234,7 +234,7 @@ Partial Public Class Form1
 
     '【私の履歴書ランキング】を保存=======================================
 
-    Private Sub 私の履歴書ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 私の履歴書ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 私の履歴書ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -251,7 +251,7 @@ Partial Public Class Form1
 
     '【備忘録ランキング】を保存=======================================
 
-    Private Sub 備忘録ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 備忘録ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 備忘録ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -268,7 +268,7 @@ Partial Public Class Form1
 
     '【ネタ帳ランキング】を保存=======================================
 
-    Private Sub ネタ帳ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ネタ帳ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ネタ帳ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -285,7 +285,7 @@ Partial Public Class Form1
 
     '【アメブロ批評ランキング】を保存=======================================
 
-    Private Sub アメブロ批評ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub アメブロ批評ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles アメブロ批評ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -302,7 +302,7 @@ Partial Public Class Form1
 
     '【部活＿サークルランキング】を保存=======================================
 
-    Private Sub 部活サークルランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 部活サークルランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 部活サークルランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -319,7 +319,7 @@ Partial Public Class Form1
 
     '【グループ＿団体ランキング】を保存=======================================
 
-    Private Sub グループ団体ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub グループ団体ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles グループ団体ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -336,7 +336,7 @@ Partial Public Class Form1
 
     '【ブログ初心者ランキング】を保存=======================================
 
-    Private Sub ブログ初心者ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ブログ初心者ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ブログ初心者ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -353,7 +353,7 @@ Partial Public Class Form1
 
     '【癒しランキング】を保存=======================================
 
-    Private Sub 癒しランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 癒しランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 癒しランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -370,7 +370,7 @@ Partial Public Class Form1
 
     '【禁煙ランキング】を保存=======================================
 
-    Private Sub 禁煙ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 禁煙ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 禁煙ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -387,7 +387,7 @@ Partial Public Class Form1
 
     '【闘病ランキング】を保存=======================================
 
-    Private Sub 闘病ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 闘病ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 闘病ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -404,7 +404,7 @@ Partial Public Class Form1
 
     '【関西ランキング】を保存=======================================
 
-    Private Sub 関西ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 関西ランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 関西ランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -421,7 +421,7 @@ Partial Public Class Form1
 
     '【アメーバピグランキング】を保存=======================================
 
-    Private Sub アメーバピグランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub アメーバピグランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles アメーバピグランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -438,7 +438,7 @@ Partial Public Class Form1
 
     '【プーぺガールランキング】を保存=======================================
 
-    Private Sub プーぺガールランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub プーぺガールランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles プーぺガールランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -455,7 +455,7 @@ Partial Public Class Form1
 
     '【ブログネタランキング】を保存=======================================
 
-    Private Sub ブログネタランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ブログネタランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ブログネタランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -472,7 +472,7 @@ Partial Public Class Form1
 
     '【AmebaPACOランキング】を保存=======================================
 
-    Private Sub AmebaPACOランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AmebaPACOランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AmebaPACOランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -489,7 +489,7 @@ Partial Public Class Form1
 
     '【ブーシュカランキング】を保存=======================================
 
-    Private Sub ブーシュカランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ブーシュカランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ブーシュカランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -506,7 +506,7 @@ Partial Public Class Form1
 
     '【アメーバなうランキング】を保存=======================================
 
-    Private Sub Amebaなうランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Amebaなうランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Amebaなうランキング１５００位ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -523,7 +523,7 @@ Partial Public Class Form1
 
     '【月間総合ランキング】を保存=======================================
 
-    Private Sub 全てのジャンル１１００００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 全てのジャンル１１００００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 全てのジャンル１１００００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -542,7 +542,7 @@ Partial Public Class Form1
 
     '【デイリー総合ランキング】を保存=======================================
 
-    Private Sub 全てのジャンル１０００１２００００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 全てのジャンル１０００１２００００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 全てのジャンル１０００１２００００ブログに足あとペタToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -560,7 +560,7 @@ Partial Public Class Form1
 
     '【グルっぽ】を表示=======================================
 
-    Private Sub 全てのジャンル３０００１４００００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 全てのジャンル３０００１４００００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 全てのジャンル３０００１４００００ブログに足あとペタToolStripMenuItem.Click
 
         ' Navigate returns at once; nothing here waits for the page to finish loading.
         Dim myUri3 As System.Uri = New System.Uri("http://group.ameba.jp/")
@@ -570,7 +570,7 @@ Partial Public Class Form1
 
     '【Amebaなう公式】を表示=======================================
 
-    Private Sub 全てのジャンル６０００１７００００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 全てのジャンル６０００１７００００ブログに足あとペタToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 全てのジャンル６０００１７００００ブログに足あとペタToolStripMenuItem.Click
 
         Dim myUri4 As System.Uri = New System.Uri("http://now.ameba.jp/now/official/")
         WebBrowser4.Navigate(myUri4)
@@ -579,11 +579,11 @@ Partial Public Class Form1
 
     '=========================================================
 
-    Private Sub グルっぽButton20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub グルっぽButton20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles グルっぽButton20.Click
         全てのジャンル３０００１４００００ブログに足あとペタToolStripMenuItem_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripButton9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
         全てのジャンル６０００１７００００ブログに足あとペタToolStripMenuItem_Click(Nothing, Nothing)
 
     End Sub
@@ -591,7 +591,7 @@ Partial Public Class Form1
     '--------------------------------------------------------------------------------------------------------------------------------------
     '【のほほんブログランキング】を保存=======================================
 
-    Private Sub のほほんToolStripMenuItem49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub のほほんToolStripMenuItem49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles のほほんToolStripMenuItem49.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)
@@ -608,7 +608,7 @@ Partial Public Class Form1
 
     '【グルメランキング】を保存=======================================
 
-    Private Sub グルメランキング５００ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub グルメランキング５００ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles グルメランキング５００ToolStripMenuItem.Click
         On Error Resume Next
 
         shokisetei_Click(Nothing, Nothing)

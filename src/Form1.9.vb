@@ -162,7 +162,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub group_ToolStripMenuItem_Click(ByVal sender As System.Object, _
-                                       ByVal e As System.EventArgs)
+                                       ByVal e As System.EventArgs) Handles group_ToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
 
@@ -362,7 +362,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub nowペタToolStripMenuItem_Click(ByVal sender As System.Object, _
-                                       ByVal e As System.EventArgs)
+                                       ByVal e As System.EventArgs) Handles nowペタToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
 
@@ -532,7 +532,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub なうペタToolStripMenuItem_Click(ByVal sender As System.Object, _
-                                   ByVal e As System.EventArgs)
+                                   ByVal e As System.EventArgs) Handles なうペタToolStripMenuItem.Click
         On Error Resume Next
         shokisetei_Click(Nothing, Nothing)
 

@@ -1,0 +1,3 @@
+﻿Public Class Dialog3評価版
+
+End Class
