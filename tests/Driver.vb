@@ -8,16 +8,29 @@
 Friend Class Driver
     Implements IDisposable
 
+    ''' <summary>The program reaches the site stand-in as its HTTP proxy on this port.</summary>
+    Public Const Port As Integer = 18931
     Public ReadOnly Form As Form1
     Public ReadOnly Seen As New List(Of String)
     Public Answer As DialogResult = DialogResult.Yes
     Private WithEvents closer As New Timer With {.Interval = 100}
+
+    Shared Sub New()
+        Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & Port)
+    End Sub
 
     Public Shared ReadOnly Property DataFolder As String
         Get
             Return My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\deleteAmeID"
         End Get
     End Property
+
+    ''' <summary>Starts the site stand-in with its shipped data; it stops when disposed.</summary>
+    Public Shared Function StartSite() As Site.Server
+        Dim site As New Site.Server("site-data.txt", Port)
+        site.Start()
+        Return site
+    End Function
 
     Public Sub New()
         Form = New Form1()
@@ -39,6 +52,26 @@ Friend Class Driver
     Public Sub Click(ByVal item As ToolStripItem)
         item.PerformClick()
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>Follows the link of WebBrowser4's page that ends with the given text, as a click would.</summary>
+    Public Sub FollowLink(ByVal ending As String)
+        Dim links As ListBox = Form.WebBrowser4.Controls.OfType(Of ListBox)().Single()
+        links.SelectedItem = links.Items.Cast(Of String)().First(Function(l) l.EndsWith(ending))
+        Form.webcompflag = False
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(links, {EventArgs.Empty})
+        WaitFor(Function() Form.webcompflag)
+    End Sub
+
+    ''' <summary>Logs in through the settings tab with the account row of the given radio button.</summary>
+    Public Sub LogIn(ByVal row As RadioButton, ByVal id As TextBox, ByVal password As TextBox, ByVal idText As String, ByVal passwordText As String)
+        Form.TabControl1.SelectedTab = Form.TabPage2
+        row.Checked = True
+        id.Text = idText
+        password.Text = passwordText
+        Form.ToolStripStatusLabel5.Text = ""
+        Form.Button3.PerformClick()
+        WaitFor(Function() Form.ToolStripStatusLabel5.Text <> "")
     End Sub
 
     Public Function SeenText(ByVal part As String) As Boolean
