@@ -74,6 +74,29 @@ Friend Class Driver
         WaitFor(Function() Form.ToolStripStatusLabel5.Text <> "")
     End Sub
 
+    ''' <summary>Clicks a list job and returns the lines of the list file it wrote.</summary>
+    Public Function RunList(ByVal item As ToolStripItem, ByVal fileName As String) As String()
+        Dim list As String = DataFolder & "\" & fileName
+        File.Delete(list)
+        Click(item)
+        Return File.ReadAllLines(list).Where(Function(l) l.Trim() <> "").ToArray()
+    End Function
+
+    ''' <summary>Loads a page in WebBrowser4 as a user would have it shown, and waits for it.</summary>
+    Public Sub Show(ByVal address As String)
+        Form.WebBrowser4.Navigate(address)
+        Form.webcompflag = False
+        WaitFor(Function() Form.webcompflag)
+    End Sub
+
+    Public Sub LogInAsAlice()
+        LogIn(Form.RadioButton11, Form.TextBox1, Form.TextBox2, "alice", "alice-pass")
+    End Sub
+
+    Public Shared Function Ids(ByVal prefix As String, ByVal count As Integer) As String()
+        Return Enumerable.Range(1, count).Select(Function(i) prefix & i.ToString("00")).ToArray()
+    End Function
+
     Public Function SeenText(ByVal part As String) As Boolean
         Return Seen.Any(Function(s) s.Contains(part))
     End Function
