@@ -13,6 +13,7 @@ Friend Class Driver
     Public ReadOnly Form As Form1
     Public ReadOnly Seen As New List(Of String)
     Public Answer As DialogResult = DialogResult.Yes
+    Public SaveAs As String
     Private WithEvents closer As New Timer With {.Interval = 100}
 
     Shared Sub New()
@@ -107,7 +108,13 @@ Friend Class Driver
             Dim message As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             Dim text As String = If(message IsNot Nothing, CStr(message.GetValue(f)), String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
             Seen.Add(f.Text & ": " & text)
-            f.DialogResult = Answer
+            Dim save As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Save")
+            If save IsNot Nothing AndAlso SaveAs IsNot Nothing Then
+                f.Controls.OfType(Of ComboBox)().Single(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = SaveAs
+                save.PerformClick()
+            Else
+                f.DialogResult = Answer
+            End If
         Next
     End Sub
 
