@@ -1218,33 +1218,33 @@ Partial Class Form1
         Me.グルっぽButton20.Name = "グルっぽButton20"
         Me.グルっぽButton20.Text = "グルっぽ"
         Me.ToolStripButton19.Name = "ToolStripButton19"
-        Me.ToolStripButton19.Text = "グルっぽメンバー"
+        Me.ToolStripButton19.Text = "メンバー"
         Me.ToolStripButton9.Name = "ToolStripButton9"
         Me.ToolStripButton9.Text = "なう公式"
         Me.ToolStripButton7.Name = "ToolStripButton7"
-        Me.ToolStripButton7.Text = "フォローしている人"
+        Me.ToolStripButton7.Text = "フォロー"
         Me.ToolStripButton6.Name = "ToolStripButton6"
-        Me.ToolStripButton6.Text = "除外者リスト"
+        Me.ToolStripButton6.Text = "除外リスト"
         Me.ToolStripButton21.Name = "ToolStripButton21"
-        Me.ToolStripButton21.Text = "ペタ除外者リスト"
+        Me.ToolStripButton21.Text = "ペタ除外"
         Me.ToolStripButton13.Name = "ToolStripButton13"
         Me.ToolStripButton13.Text = "設定"
         Me.ToolStripButton12.Name = "ToolStripButton12"
         Me.ToolStripButton12.Text = "ヘルプ"
         Me.ToolStripButton5.Name = "ToolStripButton5"
-        Me.ToolStripButton5.Text = "ホームページ"
+        Me.ToolStripButton5.Text = "HP"
         Me.ToolStripButton10.Name = "ToolStripButton10"
-        Me.ToolStripButton10.Text = "お問い合わせ"
+        Me.ToolStripButton10.Text = "問合せ"
         Me.ToolStripButton11.Name = "ToolStripButton11"
         Me.ToolStripButton11.Text = "ショップ"
         Me.ToolStripButton17.Name = "ToolStripButton17"
         Me.ToolStripButton17.Text = "オークション"
         Me.ToolStripButton14.Name = "ToolStripButton14"
-        Me.ToolStripButton14.Text = "パスワード管理"
+        Me.ToolStripButton14.Text = "PW管理"
         Me.ToolStripButton15.Name = "ToolStripButton15"
-        Me.ToolStripButton15.Text = "同期ソフト"
+        Me.ToolStripButton15.Text = "同期"
         Me.ToolStripButton16.Name = "ToolStripButton16"
-        Me.ToolStripButton16.Text = "バージョン情報"
+        Me.ToolStripButton16.Text = "情報"
         Me.ToolStripButton3.Name = "ToolStripButton3"
         Me.ToolStripButton3.Text = "終了"
         Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripButton4, Me.ToolStripButton18, Me.グルっぽButton20, Me.ToolStripButton19, Me.ToolStripButton9, Me.ToolStripButton7, Me.ToolStripButton6, Me.ToolStripButton21, Me.ToolStripButton13, Me.ToolStripButton12, Me.ToolStripButton5, Me.ToolStripButton10, Me.ToolStripButton11, Me.ToolStripButton17, Me.ToolStripButton14, Me.ToolStripButton15, Me.ToolStripButton16, Me.ToolStripButton3})
@@ -1771,7 +1771,7 @@ Partial Class Form1
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1000, 700)
+        Me.ClientSize = New System.Drawing.Size(1200, 700)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.StatusStrip1)
