@@ -28,14 +28,11 @@ Namespace Global.System.Windows.Forms
             Controls.Add(address)
         End Sub
 
-        Public Property Url As Uri
+        Public ReadOnly Property Url As Uri
             Get
                 If current Is Nothing Then Return Nothing
                 Return current.Address
             End Get
-            Set(ByVal value As Uri)
-                Navigate(value)
-            End Set
         End Property
 
         Public ReadOnly Property Document As Page
@@ -56,33 +53,34 @@ Namespace Global.System.Windows.Forms
         End Sub
 
         Public Sub Navigate(ByVal target As Uri)
-            Load(CType(WebRequest.Create(target), HttpWebRequest), True)
+            Load(target, True)
         End Sub
 
         Public Function GoBack() As Boolean
             If position <= 0 Then Return False
             position -= 1
-            Load(CType(WebRequest.Create(history(position)), HttpWebRequest), False)
+            Load(history(position), False)
             Return True
         End Function
 
         Public Function GoForward() As Boolean
             If position >= history.Count - 1 Then Return False
             position += 1
-            Load(CType(WebRequest.Create(history(position)), HttpWebRequest), False)
+            Load(history(position), False)
             Return True
         End Function
 
         Public Overrides Sub Refresh()
             MyBase.Refresh()
-            If position >= 0 Then Load(CType(WebRequest.Create(history(position)), HttpWebRequest), False)
+            If position >= 0 Then Load(history(position), False)
         End Sub
 
         ''' <summary>The current is already fetched when Navigate returns, so there is nothing left to stop.</summary>
         Public Sub [Stop]()
         End Sub
 
-        Private Sub Load(ByVal request As HttpWebRequest, ByVal remember As Boolean, Optional ByVal form As String = Nothing)
+        Private Sub Load(ByVal target As Uri, ByVal remember As Boolean, Optional ByVal form As String = Nothing)
+            Dim request As HttpWebRequest = CType(WebRequest.Create(target), HttpWebRequest)
             request.CookieContainer = Cookies
             request.AllowAutoRedirect = True
             If form IsNot Nothing Then
@@ -178,9 +176,9 @@ Namespace Global.System.Windows.Forms
                 Dim action As New Uri(Address, If(Attribute(formTag, "action"), Address.ToString()))
                 Dim query As String = String.Join("&", fields)
                 If String.Equals(Attribute(formTag, "method"), "post", StringComparison.OrdinalIgnoreCase) Then
-                    owner.Load(CType(WebRequest.Create(action), HttpWebRequest), True, query)
+                    owner.Load(action, True, query)
                 Else
-                    owner.Load(CType(WebRequest.Create(New UriBuilder(action) With {.Query = query}.Uri), HttpWebRequest), True)
+                    owner.Load(New UriBuilder(action) With {.Query = query}.Uri, True)
                 End If
             End Sub
 
