@@ -1190,7 +1190,7 @@ Partial Class Form1
         Me.全てのジャンル３０００１４００００ブログに足あとペタToolStripMenuItem.Name = "全てのジャンル３０００１４００００ブログに足あとペタToolStripMenuItem"
         Me.全てのジャンル３０００１４００００ブログに足あとペタToolStripMenuItem.Text = "グルっぽ"
         Me.group_ToolStripMenuItem.Name = "group_ToolStripMenuItem"
-        Me.group_ToolStripMenuItem.Text = "グルっぽ"
+        Me.group_ToolStripMenuItem.Text = "グルっぽメンバー"
         Me.全てのジャンル６０００１７００００ブログに足あとペタToolStripMenuItem.Name = "全てのジャンル６０００１７００００ブログに足あとペタToolStripMenuItem"
         Me.全てのジャンル６０００１７００００ブログに足あとペタToolStripMenuItem.Text = "Amebaなう公式"
         Me.nowペタToolStripMenuItem.Name = "nowペタToolStripMenuItem"

@@ -42,7 +42,6 @@ Public Class BrowserTests
 
     <Fact>
     Public Sub CacheClearingRunsRunDll32()
-        Environment.SetEnvironmentVariable("PATH", Path.GetFullPath("../../../../stubs") & ":" & Environment.GetEnvironmentVariable("PATH"))
         File.Delete("RunDll32.log")
         Using d As New Driver()
             d.Form.TabControl1.SelectedTab = d.Form.TabPage4

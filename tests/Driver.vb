@@ -18,6 +18,7 @@ Friend Class Driver
 
     Shared Sub New()
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & Port)
+        Environment.SetEnvironmentVariable("PATH", Path.GetFullPath("../../../../stubs") & ":" & Environment.GetEnvironmentVariable("PATH"))
     End Sub
 
     Public Shared ReadOnly Property DataFolder As String
@@ -96,6 +97,12 @@ Friend Class Driver
 
     Public Shared Function Ids(ByVal prefix As String, ByVal count As Integer) As String()
         Return Enumerable.Range(1, count).Select(Function(i) prefix & i.ToString("00")).ToArray()
+    End Function
+
+    ''' <summary>Waits until the browser stand-in (stubs/xdg-open) has logged this many addresses, and returns them.</summary>
+    Public Function OpenedAddresses(ByVal count As Integer) As String()
+        WaitFor(Function() File.Exists("xdg-open.log") AndAlso File.ReadAllLines("xdg-open.log").Length >= count)
+        Return File.ReadAllLines("xdg-open.log")
     End Function
 
     Public Function SeenText(ByVal part As String) As Boolean

@@ -14,6 +14,7 @@ Public Class WindowTests
 
     <Fact>
     Public Sub ExitAsksAndClosesOnlyWhenConfirmed()
+        File.Delete("xdg-open.log")
         Using d As New Driver()
             d.Answer = DialogResult.No
             d.Click(d.Form.ToolStripButton3)
@@ -21,8 +22,20 @@ Public Class WindowTests
             d.Answer = DialogResult.Yes
             d.Click(d.Form.ToolStripButton3)
             Assert.True(d.SeenText("本当に終了しますか？"))
-            Assert.True(d.SeenText("正式版のご購入をお勧めいたします"))
             Assert.True(d.Form.IsDisposed)
+            Assert.Equal(1, d.Seen.Where(Function(s) s.Contains("正式版のご購入をお勧めいたします")).Count())
+            Assert.Equal({"http://tool-maker.example/petacleaner_kesitarou_home/"}, d.OpenedAddresses(1))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WebLinksOpenTheirAddressInTheBrowser()
+        File.Delete("xdg-open.log")
+        Using d As New Driver()
+            d.Click(d.Form.ToolStripButton10)
+            d.OpenedAddresses(1)
+            GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d.Form.LinkLabel2, {New LinkLabelLinkClickedEventArgs(Nothing)})
+            Assert.Equal({"http://mail.tool-maker.example/postmail/postmail.php", "http://tool-home.example/"}, d.OpenedAddresses(2))
         End Using
     End Sub
 
