@@ -26,7 +26,7 @@ Partial Public Class Form1
         Dim outs As New StreamWriter("C:\v15fy475ny\lm3vpbz58t.txt") '上書き出力ファイル
 
         '正規表現で単語を検索
-        Dim reg As New Regex("<a href=""http://profile.ameba.jp/.*/"">プロフィール</a> |",
+        Dim reg As New Regex("<a href=""http://profile.ameba.jp/.*/"">プロフィール</a> \|",
             RegexOptions.IgnoreCase)
         Dim m As MatchCollection = reg.Matches(txt)
 
@@ -228,11 +228,15 @@ Partial Public Class Form1
         sr3.Close()
 
         ' Path must already be set by the menu handler. Writing there fails if the deleteAmeID
-        ' folder does not exist, because StreamWriter does not create folders. Under On Error
-        ' Resume Next the work file is still deleted.
+        ' folder does not exist, because StreamWriter does not create folders. Then the work file
+        ' is kept and the error is shown.
         Dim sw3 As New StreamWriter(Path, False, System.Text.Encoding.GetEncoding(65001))
         sw3.Write(txt2)
         sw3.Close()
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         System.IO.File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
     End Sub
 
@@ -289,6 +293,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ToolStripMenuItem37_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem37.Click
+        On Error Resume Next
         '今日ついたペタに感謝のペタ返し
         Call shokisetei_Click(Nothing, Nothing)
         petaURL = "http://peta.ameba.jp/p/showPeta.do"
@@ -327,8 +332,8 @@ Partial Public Class Form1
         ' One page is read for every 20 stamps, rounded up. For example, 45 gives 2.25, which
         ' rounds to 3 pages. 0 gives no pages, and the For loop in the worker then runs no times.
         Dim str As Double
-        ' If the count was not found, result3 is empty and CDbl throws. This handler has no On
-        ' Error Resume Next, so the error leaves the method.
+        ' If the count was not found, result3 is empty and CDbl throws. On Error Resume Next
+        ' skips it, so str stays 0 and no page is read.
         str = CDbl(result3) / 20
         str = Math.Ceiling(str)
         kanshapeta_loop = CInt(str)
@@ -406,6 +411,10 @@ Partial Public Class Form1
         Dim sw3 As New StreamWriter(Path, False, System.Text.Encoding.GetEncoding(65001))
         sw3.Write(txt2)
         sw3.Close()
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         System.IO.File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
     End Sub
@@ -489,6 +498,10 @@ Partial Public Class Form1
         Dim sw3 As New StreamWriter(Path, False, System.Text.Encoding.GetEncoding(65001))
         sw3.Write(txt2)
         sw3.Close()
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         System.IO.File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
     End Sub
@@ -669,6 +682,10 @@ Partial Public Class Form1
         Dim sw3 As New StreamWriter(Path, False, System.Text.Encoding.GetEncoding(65001))
         sw3.Write(txt2)
         sw3.Close()
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         System.IO.File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
     End Sub

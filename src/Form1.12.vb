@@ -67,6 +67,10 @@ Partial Public Class Form1
         Dim objStreamdata_all_ango As New System.IO.FileStream(strSample3, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.ReadWrite)
         Dim Encoding_Text3 As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
         objStreamReader_ango = New System.IO.StreamReader(objStreamdata_all_ango, Encoding_Text3)
+        If Err.Number <> 0 Then ''入力ファイルを開けなかったら削除せずに知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
 
 
         Do
@@ -130,6 +134,11 @@ Partial Public Class Form1
 
                 petaURL = ("http://peta.ameba.jp/p/deletePeta.do?encPetaTargetId=" & Line全削除暗号 & "&pageNo=" & Line全削除ページ & "&service=" & 全削除種類 & "&key=" & login_get)
                 WebBrowser4.Navigate(petaURL)
+                webcompflag = False ''初期化
+                Do Until webcompflag ''削除の読み込みが終わるまで待つ
+                    Application.DoEvents()
+                    Thread.Sleep(100) ''0.1秒待つ
+                Loop
 
                 ListBox1.Items.Add(Line全削除ＩＤ) '' OKリストに追加する        
                 Label3_Click(Nothing, Nothing) 'データの数を－１していく・実行
@@ -443,7 +452,11 @@ Partial Public Class Form1
 #End Region
 #End Region
 
-        個別削除スタート(Nothing, Nothing)
+        If Err.Number <> 0 Then ''読み込みや抽出に失敗したら削除せずに知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            個別削除スタート(Nothing, Nothing)
+        End If
 
         Call System.IO.File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
@@ -590,6 +603,11 @@ Partial Public Class Form1
                 petaURL = ("http://peta.ameba.jp/p/deletePeta.do?encPetaTargetId=" & Line個別削除暗号 & "&pageNo=" & Line個別削除ページ & "&service=" & Line個別削除種類 & "&key=" & login_get)
 
                 WebBrowser4.Navigate(petaURL)
+                webcompflag = False ''初期化
+                Do Until webcompflag ''削除の読み込みが終わるまで待つ
+                    Application.DoEvents()
+                    Thread.Sleep(100) ''0.1秒待つ
+                Loop
 
                 ListBox1.Items.Add(Line個別削除ＩＤ) ''ListBox1にてOKとなったリストを表示する。
                 Label3_Click(Nothing, Nothing) 'データの数を－１していく・実行
@@ -692,7 +710,7 @@ Partial Public Class Form1
         Dim url As String
         '----------------------------------------------------------------------------
 
-        url = "http://www.ameba.jp/login.do"
+        url = "https://www.ameba.jp/login.do"
 
         WebBrowser4.Navigate(url)
         '==============================================

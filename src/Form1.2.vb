@@ -65,7 +65,7 @@ Partial Public Class Form1
 
         ' .* does not cross a line break, so the href is taken only from the line that holds the
         ' first petaLink anchor.
-        Dim myRegex As New Regex("<a class=""petaLink"" href="".*"">", RegexOptions.IgnoreCase)
+        Dim myRegex As New Regex("<a class=""petaLink"" href="".*?"">", RegexOptions.IgnoreCase)
 
         Dim myMatch As Match = myRegex.Match(strResult)
 
@@ -350,7 +350,7 @@ Partial Public Class Form1
 
         '余分なものを正規表現で消したものを出力
 
-        Dim myRegex As New Regex("<a target=""_blank"" href=""http://ameblo.jp/.*/entry-", RegexOptions.IgnoreCase)
+        Dim myRegex As New Regex("<a target=""_blank"" href=""http://ameblo.jp/.*?/entry-", RegexOptions.IgnoreCase)
 
         Dim myMatches As MatchCollection = myRegex.Matches(strResult)
 
@@ -515,6 +515,10 @@ Partial Public Class Form1
         '閉じる
         sw999.Close()
 
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         'ファイル消去
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
@@ -640,6 +644,10 @@ Partial Public Class Form1
         '閉じる
         sw999.Close()
 
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         'ファイル消去
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
@@ -759,6 +767,10 @@ Partial Public Class Form1
         '閉じる
         sw999.Close()
 
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         'ファイル消去
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
@@ -871,7 +883,7 @@ Partial Public Class Form1
 
         '余分なものを正規表現で消したものを出力
 
-        Dim myRegex As New Regex("<a target=""_blank"" href=""http://profile.ameba.jp/.*"" class=""profThmb"">", RegexOptions.IgnoreCase)
+        Dim myRegex As New Regex("<a target=""_blank"" href=""http://profile.ameba.jp/.*?"" class=""profThmb"">", RegexOptions.IgnoreCase)
 
         Dim myMatches As MatchCollection = myRegex.Matches(strResult)
 
@@ -1177,6 +1189,10 @@ Partial Public Class Form1
         '閉じる
         sw999.Close()
 
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         'ファイル消去
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
@@ -1272,6 +1288,10 @@ Partial Public Class Form1
         '閉じる
         sw999.Close()
 
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         'ファイル消去
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 

@@ -85,6 +85,10 @@ Partial Public Class Form1
         Dim wf As New System.IO.StreamWriter(saveDirectory, False, encode)
         wf.Write(jyogaichild1)
         wf.Close()
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         ' Deleting the temporary file keeps the next run's appends from starting on old data.
         System.IO.File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
     End Sub
@@ -167,10 +171,10 @@ Partial Public Class Form1
             s100022 = sr5.ReadToEnd()
             sr5.Close()
 
-            ' After the last line, ReadLine returns Nothing and Regex.Replace raises. On Error
-            ' Resume Next carries on with strju91 still holding the previous pass's result, so
-            ' that pass rewrites the file with the text it already holds.
+            ' After the last line, or when the list could not be opened, jyogai1 is Nothing and the
+            ' loop ends before the file is rewritten, so the list keeps its text.
             jyogai1 = sr.ReadLine
+            If jyogai1 Is Nothing Then Exit Do
             '文字列中の文字列Aを文字列Bに置き換える
             strju91 = System.Text.RegularExpressions.Regex.Replace(s100022, jyogai1, "")
             Dim saveDirectory15 As String = "C:\v15fy475ny\lm3vpbz58t.txt"
@@ -182,6 +186,7 @@ Partial Public Class Form1
             wf15.Close()
             '閉じる
         Loop Until jyogai1 = Nothing
+        sr.Close()
         ' Blank lines are squeezed out only after every exclusion has run, so the gaps left by all
         ' removed entries are closed in one pass.
         kuhakushori(Nothing, Nothing)

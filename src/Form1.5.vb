@@ -704,7 +704,7 @@ Partial Public Class Form1
         Call yomikomi_Click(sender, e)
         Call Label22_Click(sender, e)
 
-        Path = MyDocumentfilePath & "\deleteAmeID\" & "ペタＩＤ＿韓流スター＿ドラマランキン５００ＩＤ.txt"
+        Path = MyDocumentfilePath & "\deleteAmeID\" & "ペタＩＤ＿韓流スター＿ドラマランキング５００ＩＤ.txt"
         datadownload = "http://ranking.ameba.jp/genre/detail?genreCode=hanryustar&page="
 
         Call Button555_Click(sender, e)

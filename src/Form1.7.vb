@@ -633,7 +633,7 @@ Partial Public Class Form1
 
         petaURL = WebBrowser4.Url.ToString
         Dim amebi22 As String = Regex.Replace(petaURL, "http://ameblo.jp/", "")
-        ambloid2 = Regex.Replace(amebi22, "/", "")
+        ambloid2 = Regex.Replace(amebi22, "/.*", "")
 
         pageyomikomi_Click(Nothing, Nothing)
 
@@ -679,7 +679,7 @@ Partial Public Class Form1
 
         petaURL = WebBrowser4.Url.ToString
         Dim amebi22 As String = Regex.Replace(petaURL, "http://ameblo.jp/", "")
-        ambloid2 = Regex.Replace(amebi22, "/", "")
+        ambloid2 = Regex.Replace(amebi22, "/.*", "")
 
         pageyomikomi_Click(Nothing, Nothing)
 

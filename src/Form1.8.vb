@@ -27,7 +27,7 @@ Partial Public Class Form1
         ' removed wherever it appears in the address.
         amebid1 = System.Text.RegularExpressions.Regex.Replace(petaURL, "http://ameblo.jp/", "")
         '【アメンバーID】
-        ambloid2 = System.Text.RegularExpressions.Regex.Replace(amebid1, "/", "")
+        ambloid2 = System.Text.RegularExpressions.Regex.Replace(amebid1, "/.*", "")
 
         pageyomikomi_Click(Nothing, Nothing)
         'フォルダが存在しない時の処理
@@ -733,9 +733,13 @@ Partial Public Class Form1
         '閉じる
         sw28.Close()
 
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         ' Every step above appends to this temporary file, so deleting it here lets the next
-        ' run start from an empty file. Under On Error Resume Next it runs even when an
-        ' earlier step failed.
+        ' run start from an empty file. It is kept, and the error shown, when the list could not
+        ' be read back or saved.
         System.IO.File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
     End Sub
@@ -934,6 +938,10 @@ Partial Public Class Form1
         '閉じる
         sw28.Close()
 
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         ' Removing the temporary file keeps later appends from mixing with this run's pages.
         System.IO.File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 

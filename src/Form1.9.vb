@@ -109,6 +109,10 @@ Partial Public Class Form1
         sw5_empty.Write(base_sama)
         sw5_empty.Close()
 
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         ''【工程t】⑩一時ファイルを削除
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
     End Sub
@@ -213,7 +217,7 @@ Partial Public Class Form1
         End If
 
         ' strResult_group2 is a String. Comparing it with a number converts it to a number first.
-        If strResult_group2 < 0 Then
+        If strResult_group2 = 0 Then
             MessageBox.Show("0人数です。", "対象者", MessageBoxButtons.OK, MessageBoxIcon.Question)
             Exit Sub
         End If
@@ -315,6 +319,10 @@ Partial Public Class Form1
         sw5_empty.Write(Base_samaname)
         sw5_empty.Close()
 
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         ''【工程t】⑩一時ファイルを削除
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
@@ -465,7 +473,7 @@ Partial Public Class Form1
         Base_now = sr22_now.ReadToEnd
         sr22_now.Close()
         ''③正規表現を適用し、ID以外の部分を消す。
-        humei_strResult = Regex.Replace(Base_now, "/"">プロフィール</a> |", "")
+        humei_strResult = Regex.Replace(Base_now, "/"">プロフィール</a> \|", "")
 
         Dim sw4_syokika As New StreamWriter("C:\v15fy475ny\lm3vpbz58t.txt", False, System.Text.Encoding.GetEncoding(65001))
         sw4_syokika.WriteLine("startpagepeta")
@@ -487,6 +495,10 @@ Partial Public Class Form1
         sw5_empty.Write(Base_samaname)
         sw5_empty.Close()
 
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         ''【工程t】⑩一時ファイルを削除
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
@@ -500,7 +512,7 @@ Partial Public Class Form1
         sr22.Close()
 
         Dim sw22 As New StreamWriter("C:\v15fy475ny\lm3vpbz58t.txt")
-        Reg = "<a href=""http://profile.ameba.jp/.*/"">プロフィール</a> |"
+        Reg = "<a href=""http://profile.ameba.jp/.*/"">プロフィール</a> \|"
         Dim r22 As New Regex(Reg, RegexOptions.IgnoreCase)
         Dim m_ameba As MatchCollection = r22.Matches(Base)
 
@@ -640,7 +652,7 @@ Partial Public Class Form1
         Base_siteiru = sr22_siteiru.ReadToEnd
         sr22_siteiru.Close()
         ''③正規表現を適用し、ID以外の部分を消す。
-        humei_strResult = Regex.Replace(Base_siteiru, "/"">プロフィール</a> |", "")
+        humei_strResult = Regex.Replace(Base_siteiru, "/"">プロフィール</a> \|", "")
 
         Dim sw4_syokika As New StreamWriter("C:\v15fy475ny\lm3vpbz58t.txt", False, System.Text.Encoding.GetEncoding(65001))
         sw4_syokika.WriteLine("startpagepeta")
@@ -663,6 +675,10 @@ Partial Public Class Form1
         sw5_empty.Write(Base_samaname)
         sw5_empty.Close()
 
+        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
+            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         ''【工程t】⑩一時ファイルを削除
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 

@@ -80,6 +80,8 @@ Namespace Global.System.Windows.Forms
         End Sub
 
         Private Sub Load(ByVal target As Uri, ByVal remember As Boolean, Optional ByVal form As String = Nothing)
+            ' The site stand-in has no TLS: an https address is asked of it as plain http, through the same proxy.
+            If target.Scheme = Uri.UriSchemeHttps Then target = New UriBuilder(target) With {.Scheme = Uri.UriSchemeHttp, .Port = -1}.Uri
             Dim request As HttpWebRequest = CType(WebRequest.Create(target), HttpWebRequest)
             request.CookieContainer = Cookies
             request.AllowAutoRedirect = True

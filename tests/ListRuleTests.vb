@@ -10,6 +10,11 @@ Public Class ListRuleTests
             window.Button1.PerformClick()
             Dim list As String() = d.RunList(d.Form.ダメ女ランキング１５００位ToolStripMenuItem, "ペタＩＤ＿ダメ女ランキング５００ＩＤ.txt")
             Assert.Equal({"startpagepeta"}.Concat(Driver.Ids("dame", 25).Except({"dame03", "dame17"})), list)
+            d.Click(d.Form.ペタ除外者リストToolStripMenuItem)
+            window = Application.OpenForms.OfType(Of jyogaishori1)().Single()
+            window.TextBox1.Text = ""
+            window.Button1.PerformClick()
+            Assert.Equal({"startpagepeta"}.Concat(Driver.Ids("dame", 25)), d.RunList(d.Form.ダメ女ランキング１５００位ToolStripMenuItem, "ペタＩＤ＿ダメ女ランキング５００ＩＤ.txt"))
         End Using
     End Sub
 

@@ -20,6 +20,7 @@ Public Class ListTests
     <Fact>
     Public Sub ReceivedGivenAndTodaysPetaLists()
         Using site As Site.Server = Driver.StartSite(), d As New Driver()
+            d.Click(d.Form.ToolStripMenuItem37)
             d.LogInAsAlice()
             Dim received As String = String.Join(vbLf, d.RunList(d.Form.ToolStripMenuItem38, "ついたペタ２０名分ＩＤ.txt"))
             Assert.Contains(">visitor20<", received)
@@ -59,6 +60,8 @@ Public Class ListTests
             Assert.Equal({"startpagepeta"}.Concat(Driver.Ids("bobfriend", 25)), d.RunList(d.Form.ToolStripMenuItem47, "ペタＩＤ＿他人の承認したアメンバーＩＤ.txt"))
             d.Show("http://ameblo.jp/bob/")
             Assert.Equal({"startpagepeta"}.Concat(Driver.Ids("bobsenpai", 22)), d.RunList(d.Form.ToolStripMenuItem48, "ペタＩＤ＿他人の承認してくれたアメンバーＩＤ.txt"))
+            d.Show("http://ameblo.jp/bob/entry-1.html")
+            Assert.Equal({"startpagepeta"}.Concat(Driver.Ids("bobsenpai", 22)), d.RunList(d.Form.ToolStripMenuItem48, "ペタＩＤ＿他人の承認してくれたアメンバーＩＤ.txt"))
         End Using
     End Sub
 
@@ -78,7 +81,9 @@ Public Class ListTests
         Using site As Site.Server = Driver.StartSite(), d As New Driver()
             d.LogInAsAlice()
             Assert.Equal({"startpagepeta"}.Concat(Driver.Ids("follower", 25)), d.RunList(d.Form.nowペタToolStripMenuItem, "ペタＩＤ＿フォローされている人.txt"))
+            Assert.DoesNotContain("", File.ReadAllLines(Driver.DataFolder & "\ペタＩＤ＿フォローされている人.txt"))
             Assert.Equal({"startpagepeta"}.Concat(Driver.Ids("star", 25)), d.RunList(d.Form.なうペタToolStripMenuItem, "ペタＩＤ＿フォローしている人.txt"))
+            Assert.DoesNotContain("", File.ReadAllLines(Driver.DataFolder & "\ペタＩＤ＿フォローしている人.txt"))
             Assert.Equal({"startpagepeta"}.Concat(Driver.Ids("star", 25)), d.RunList(d.Form.ToolStripButton7, "ペタＩＤ＿フォローしている人.txt"))
         End Using
     End Sub

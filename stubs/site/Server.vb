@@ -136,7 +136,7 @@ Public Class Server
                 SyncLock Petas
                     mine = Petas.Where(Function(p) p.Owner = user).ToArray()
                 End SyncLock
-                send("<p>今日ついたペタ：<span><strong>" & mine.Count(Function(p) p.Today) & "</strong>ペタ</span></p>")
+                If user IsNot Nothing Then send("<p>今日ついたペタ：<span><strong>" & mine.Count(Function(p) p.Today) & "</strong>ペタ</span></p>")
                 For Each p As Peta In Slice(mine, page, 20)
                     send("<a href=""http://ameblo.jp/" & p.From & "/"" title=""" & p.From & """>" & p.From & "</a>")
                     send("<ul>")
@@ -154,9 +154,7 @@ Public Class Server
                 Next
             Case host = "blog.ameba.jp" AndAlso path.EndsWith("/readerlist.do")
                 Dim list As String() = Related(Readers, user, 0)
-                For Each id As String In Slice(list, page, 20)
-                    send("<a target=""_blank"" href=""http://profile.ameba.jp/" & id & """ class=""profThmb"">")
-                Next
+                send(String.Concat(Slice(list, page, 20).Select(Function(id) "<a target=""_blank"" href=""http://profile.ameba.jp/" & id & """ class=""profThmb"">")))
                 Next_(send, list.Length, page, 20, "<a href=""?pageID=" & (page + 1) & """ class=""right"">次へ</a>")
             Case host = "blog.ameba.jp" AndAlso path.EndsWith("/favoritelist.do")
                 Dim list As String() = Related(Readers, user, 1)
