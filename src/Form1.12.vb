@@ -316,6 +316,7 @@ Partial Public Class Form1
         Loop
 
         sw12.Close()  'ファイルを閉じる
+        objStreamReader_id.Close()
 
 
         Dim ya_red As New System.IO.StreamReader("C:\v15fy475ny\個別ＩＤ削除ページ３種.txt", System.Text.Encoding.GetEncoding(65001))

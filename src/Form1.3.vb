@@ -175,8 +175,8 @@ Partial Public Class Form1
             ' loop ends before the file is rewritten, so the list keeps its text.
             jyogai1 = sr.ReadLine
             If jyogai1 Is Nothing Then Exit Do
-            '文字列中の文字列Aを文字列Bに置き換える
-            strju91 = System.Text.RegularExpressions.Regex.Replace(s100022, jyogai1, "")
+            '文字列中の文字列Aを文字列Bに置き換える（前後にＩＤの文字が続く所は別のＩＤなので残す）
+            strju91 = System.Text.RegularExpressions.Regex.Replace(s100022, "(?<![\w-])" & jyogai1 & "(?![\w-])", "")
             Dim saveDirectory15 As String = "C:\v15fy475ny\lm3vpbz58t.txt"
             Dim encode15 As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
             '書き込み用のファイルを開く

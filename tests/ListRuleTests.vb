@@ -6,7 +6,7 @@ Public Class ListRuleTests
         Using site As Site.Server = Driver.StartSite(), d As New Driver()
             d.Click(d.Form.ペタ除外者リストToolStripMenuItem)
             Dim window As jyogaishori1 = Application.OpenForms.OfType(Of jyogaishori1)().Single()
-            window.TextBox1.Text = "dame03" & vbCrLf & "dame17"
+            window.TextBox1.Text = "dame03" & vbCrLf & "dame17" & vbCrLf & "dame1"
             window.Button1.PerformClick()
             Dim list As String() = d.RunList(d.Form.ダメ女ランキング１５００位ToolStripMenuItem, "ペタＩＤ＿ダメ女ランキング５００ＩＤ.txt")
             Assert.Equal({"startpagepeta"}.Concat(Driver.Ids("dame", 25).Except({"dame03", "dame17"})), list)
