@@ -550,7 +550,6 @@ Partial Public Class Form1
         Path = MyDocumentfilePath & "\deleteAmeID\アメンバー承認した人ＩＤ.txt"
         petaURL = "http://ucsamember.ameba.jp/amemberList.do"
 
-        Dim urll As String = petaURL
 
         WebBrowser4.Navigate(petaURL)
         webcompflag = False
@@ -593,7 +592,6 @@ Partial Public Class Form1
         Path = MyDocumentfilePath & "\deleteAmeID\アメンバーに申請した人ＩＤ.txt"
         petaURL = "http://ucsamember.ameba.jp/ownerList.do"
 
-        Dim urll As String = petaURL
 
         WebBrowser4.Navigate(petaURL)
         webcompflag = False
@@ -641,7 +639,6 @@ Partial Public Class Form1
         Path = MyDocumentfilePath & "\deleteAmeID\ペタＩＤ＿他人の読者リストＩＤ.txt"
 
 
-        Dim urll As String = petaURL
 
         WebBrowser4.Navigate(petaURL)
         webcompflag = False
@@ -686,7 +683,6 @@ Partial Public Class Form1
         Label22_Click(Nothing, Nothing)
         Path = MyDocumentfilePath & "\deleteAmeID\ペタＩＤ＿他人の承認したアメンバーＩＤ.txt"
 
-        Dim urll As String = petaURL
 
         WebBrowser4.Navigate(petaURL)
         webcompflag = False

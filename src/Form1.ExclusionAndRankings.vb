@@ -94,7 +94,6 @@ Partial Public Class Form1
     End Sub
     Private Sub kanshapeta_tuita_tuketa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         On Error Resume Next
-        Dim settingURL As String = petaURL
         WebBrowser4.Navigate(petaURL)
         webcompflag = False
         ' Navigate returns before the page has loaded. This loop pumps messages with DoEvents so

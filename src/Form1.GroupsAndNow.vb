@@ -183,7 +183,6 @@ Partial Public Class Form1
 
         'データのダウンロード
 
-        Dim url11 As String = petaURL
         WebBrowser4.Navigate(petaURL)
         webcompflag = False
         While webcompflag = False

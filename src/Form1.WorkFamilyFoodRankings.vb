@@ -5,10 +5,8 @@ Partial Public Class Form1
 	Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' This handler has no Handles clause, and neither do the other genre handlers. Each one runs
-    ''' only if its menu item's Click event is hooked to it, for example by the designer or by
-    ''' AddHandler. Every handler keeps the same order: reset, reload, the Label22 step, set the
-    ''' genre's file and URL, then run Button555_Click.
+    ''' Menu handler for one genre ranking. Every genre handler keeps the same order: reset,
+    ''' reload, the Label22 step, set the genre's file and URL, then run Button555_Click.
     ''' </summary>
     Private Sub エンジニアランキング１５００位ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles エンジニアランキング１５００位ToolStripMenuItem.Click
         ' With On Error Resume Next, a failure in any call below is dropped and the next statement

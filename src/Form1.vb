@@ -82,7 +82,7 @@ Partial Public Class Form1
         ComboBox3.Items.Add("4ﾍﾟｰｼﾞﾏﾃﾞ")
         ComboBox3.Items.Add("5ﾍﾟｰｼﾞﾏﾃﾞ")
         ComboBox3.Items.Add("全ﾍﾟｰｼﾞ")
-        Dim tmp As DirectoryInfo = System.IO.Directory.CreateDirectory("C:\v15fy475ny")
+        System.IO.Directory.CreateDirectory("C:\v15fy475ny")
     End Sub
     Public Sub Form1_Load4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
@@ -113,7 +113,6 @@ Partial Public Class Form1
     End Sub
     Public Sub Form1_Load5(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
-        Dim SampleDate As New DateTime(2002, 5, 12, 20, 30, 15, 123)
 
         Dim sampleDate1 As DateTime = DateTime.Now
         ' hh is the 12-hour clock, so tt (the AM/PM designator of the current culture) is what
@@ -127,11 +126,11 @@ Partial Public Class Form1
     Public Sub Form1_Load6(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         MyDocumentfilePath = My.Computer.FileSystem.SpecialDirectories.MyDocuments
-        Dim tmp As DirectoryInfo = System.IO.Directory.CreateDirectory(MyDocumentfilePath & "\deleteAmeID")
-        Dim tmp2 As DirectoryInfo = System.IO.Directory.CreateDirectory(MyDocumentfilePath & "\deleteAmeID")
+        System.IO.Directory.CreateDirectory(MyDocumentfilePath & "\deleteAmeID")
+        System.IO.Directory.CreateDirectory(MyDocumentfilePath & "\deleteAmeID")
         ' CreateDirectory also creates any missing parent folders and does nothing to folders that
         ' already exist. Running these calls on every start is harmless.
-        Dim tmp3 As DirectoryInfo = System.IO.Directory.CreateDirectory(MyDocumentfilePath & "\deleteAmeID\seting\data\importing")
+        System.IO.Directory.CreateDirectory(MyDocumentfilePath & "\deleteAmeID\seting\data\importing")
 
         ' Append is False, so the list file is overwritten on every start and any entries from an
         ' earlier session are replaced.
@@ -152,10 +151,8 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub login(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         On Error Resume Next
-        Const URL As String = "http://www.ameba.jp/"
 
         petaURL = "http://www.ameba.jp/"
-        Dim url3 As String = petaURL
         WebBrowser4.Navigate(petaURL)
         webcompflag = False
         Dim n As Integer
@@ -218,10 +215,8 @@ Partial Public Class Form1
     Private Sub ToolStripButton13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         On Error Resume Next
 
-        Const URL As String = "http://www.ameba.jp/"
 
         petaURL = "http://www.ameba.jp/"
-        Dim url3 As String = petaURL
         WebBrowser4.Navigate(petaURL)
         webcompflag = False
         ' This uses the same detection as login, but it checks the flag every 100 ms with no extra
