@@ -67,10 +67,7 @@ Partial Public Class Form1
         Dim objStreamdata_all_ango As New System.IO.FileStream(strSample3, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.ReadWrite)
         Dim Encoding_Text3 As System.Text.Encoding = System.Text.Encoding.GetEncoding(65001)
         objStreamReader_ango = New System.IO.StreamReader(objStreamdata_all_ango, Encoding_Text3)
-        If Err.Number <> 0 Then ''入力ファイルを開けなかったら削除せずに知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''入力ファイルを開けなかったら削除せずに知らせる
 
 
         Do
@@ -453,11 +450,7 @@ Partial Public Class Form1
 #End Region
 #End Region
 
-        If Err.Number <> 0 Then ''読み込みや抽出に失敗したら削除せずに知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        Else
-            個別削除スタート(Nothing, Nothing)
-        End If
+        If Not 失敗したら知らせる() Then 個別削除スタート(Nothing, Nothing) ''読み込みや抽出に失敗したら削除せずに知らせる
 
         Call System.IO.File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 

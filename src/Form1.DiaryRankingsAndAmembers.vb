@@ -733,10 +733,7 @@ Partial Public Class Form1
         '閉じる
         sw28.Close()
 
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         ' Every step above appends to this temporary file, so deleting it here lets the next
         ' run start from an empty file. It is kept, and the error shown, when the list could not
         ' be read back or saved.
@@ -938,10 +935,7 @@ Partial Public Class Form1
         '閉じる
         sw28.Close()
 
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         ' Removing the temporary file keeps later appends from mixing with this run's pages.
         System.IO.File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 

@@ -85,10 +85,7 @@ Partial Public Class Form1
         Dim wf As New System.IO.StreamWriter(saveDirectory, False, encode)
         wf.Write(jyogaichild1)
         wf.Close()
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         ' Deleting the temporary file keeps the next run's appends from starting on old data.
         System.IO.File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
     End Sub
@@ -209,6 +206,16 @@ Partial Public Class Form1
         wf30.Write(strju92)
         wf30.Close()
     End Sub
+
+    ''' <summary>
+    ''' After a step under On Error Resume Next, shows the error it left in Err and returns True, so
+    ''' the caller can stop before deleting or sending anything. Returns False when nothing failed.
+    ''' </summary>
+    Private Function 失敗したら知らせる() As Boolean
+        If Err.Number = 0 Then Return False
+        MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Return True
+    End Function
     Private Sub ToolStripButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton21.Click
         On Error Resume Next
         ' Show opens the form's default instance without blocking, so this returns at once.

@@ -109,10 +109,7 @@ Partial Public Class Form1
         sw5_empty.Write(base_sama)
         sw5_empty.Close()
 
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         ''【工程t】⑩一時ファイルを削除
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
     End Sub
@@ -318,10 +315,7 @@ Partial Public Class Form1
         sw5_empty.Write(Base_samaname)
         sw5_empty.Close()
 
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         ''【工程t】⑩一時ファイルを削除
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
@@ -494,10 +488,7 @@ Partial Public Class Form1
         sw5_empty.Write(Base_samaname)
         sw5_empty.Close()
 
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         ''【工程t】⑩一時ファイルを削除
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
@@ -674,10 +665,7 @@ Partial Public Class Form1
         sw5_empty.Write(Base_samaname)
         sw5_empty.Close()
 
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         ''【工程t】⑩一時ファイルを削除
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 

@@ -515,10 +515,7 @@ Partial Public Class Form1
         '閉じる
         sw999.Close()
 
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         'ファイル消去
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
@@ -644,10 +641,7 @@ Partial Public Class Form1
         '閉じる
         sw999.Close()
 
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         'ファイル消去
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
@@ -767,10 +761,7 @@ Partial Public Class Form1
         '閉じる
         sw999.Close()
 
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         'ファイル消去
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
@@ -1189,10 +1180,7 @@ Partial Public Class Form1
         '閉じる
         sw999.Close()
 
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         'ファイル消去
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
@@ -1288,10 +1276,7 @@ Partial Public Class Form1
         '閉じる
         sw999.Close()
 
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         'ファイル消去
         File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 

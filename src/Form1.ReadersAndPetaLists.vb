@@ -233,10 +233,7 @@ Partial Public Class Form1
         Dim sw3 As New StreamWriter(Path, False, System.Text.Encoding.GetEncoding(65001))
         sw3.Write(txt2)
         sw3.Close()
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         System.IO.File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
     End Sub
 
@@ -411,10 +408,7 @@ Partial Public Class Form1
         Dim sw3 As New StreamWriter(Path, False, System.Text.Encoding.GetEncoding(65001))
         sw3.Write(txt2)
         sw3.Close()
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         System.IO.File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
     End Sub
@@ -498,10 +492,7 @@ Partial Public Class Form1
         Dim sw3 As New StreamWriter(Path, False, System.Text.Encoding.GetEncoding(65001))
         sw3.Write(txt2)
         sw3.Close()
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         System.IO.File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
     End Sub
@@ -682,10 +673,7 @@ Partial Public Class Form1
         Dim sw3 As New StreamWriter(Path, False, System.Text.Encoding.GetEncoding(65001))
         sw3.Write(txt2)
         sw3.Close()
-        If Err.Number <> 0 Then ''リストを保存できなかったら作業ファイルを残して知らせる
-            MessageBox.Show(Err.Description, "状況", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+        If 失敗したら知らせる() Then Exit Sub ''リストを保存できなかったら作業ファイルを残して知らせる
         System.IO.File.Delete("C:\v15fy475ny\lm3vpbz58t.txt")
 
     End Sub
